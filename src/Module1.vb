@@ -12,6 +12,8 @@ Module Module1
     Public CustName As String
     Public jobArr(10, 3) As String
     Public JobNum As Integer = 7
+    Public gm, DeleteXls, SpieceilFields As Boolean
+    Public BarcodeSug, barcode90d, Logo2Name, Logo3Name As String
     Sub Main()
         Dim conv1 As String = ""
         Dim fil As IO.StreamReader
@@ -53,8 +55,9 @@ nextt:
 
         fil = New IO.StreamReader(Application.StartupPath & "\Conf.DAT", System.Text.Encoding.Default)
         Try
-            ' Only the first line of Conf.DAT is read, as the database path.
+            ' The first line of Conf.DAT is the database path; the other settings follow it.
             dbPath = fil.ReadLine
+            readConfFile(fil)
             fil.Close()
         Catch ex As Exception
             fil.Close()
@@ -67,8 +70,12 @@ next0:
             If dbPath = "" Then
                 dbPath = My.Application.Info.DirectoryPath & "\ValrebexBooks.mdb"
             End If
+            ' dbPath is kept as the folder and dbFileName as the file, as frmEditConf and the backups read them.
+            dbFileName = Mid(dbPath, InStrRev(dbPath, "\") + 1) : dbPath = Left(dbPath, Math.Max(InStrRev(dbPath, "\") - 1, 0))
 
-            cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & ";Jet OLEDB:Database Password=<DB_PASSWORD>;Persist Security Info=False"
+            cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & "\" & dbFileName & ";Jet OLEDB:Database Password=<DB_PASSWORD>;Persist Security Info=False"
+            GetPrgConf()
+            LoadLblConf()
             UpdateNewCopyTbl()
             MainForm = New frmMainNew
             ' The process ends as soon as this handler returns.
@@ -85,7 +92,7 @@ next0:
         Dim det(10) As String
 
         'update Copy
-        If FileExists(dbPath) = False Then
+        If FileExists(dbPath & "\" & dbFileName) = False Then
             Exit Sub
         End If
         Try
@@ -174,7 +181,7 @@ next0:
         End Try
     End Sub
 
-    Public Sub writexls(ByRef DataGridView1 As DataGridView, ByVal sender As Object, ByVal firstCol As Boolean)
+    Public Sub writexls(ByRef DataGridView1 As DataGridView, ByVal sender As Object, ByVal firstCol As Boolean, Optional ByVal a As Integer = 0, Optional ByVal b As Integer = 0, Optional ByVal c As Integer = 0)
         Dim time As Integer
         Dim titr, sh As String
         Dim shlast As Long
@@ -409,6 +416,65 @@ next0:
     End Sub
 
 
+    ''' <summary>
+    ''' Prints the rows of sql with the report rpt, else DefaultJob, else the one picked in
+    ''' frmChosseJobRDP (a layout of jobArr or a Personal file, with its quantity); qty copies.
+    ''' </summary>
+    Public Sub PrintSticks(ByVal sql As String, ByVal qty As Integer, ByVal tbl As String, ByVal showQty As Boolean, ByVal rpt As String)
+        Try
+            Dim dad As New OleDbDataAdapter(sql, cnString)
+            Dim ds As New DataSet
+            dad.Fill(ds, tbl)
+            If ds.Tables(0).Rows.Count <= 0 Then
+                CMsgBox("לא נמצאו שורות להדפסה")
+                Exit Sub
+            End If
+            getdet(0) = rpt
+            getdet(1) = ""
+            getdet(2) = qty
+            If getdet(0) = "" Then getdet(0) = DefaultJob
+            If getdet(0) = "" Then
+                Dim frmJob As New frmChosseJobRDP
+                frmJob.todo = "get"
+                frmJob.showQty = showQty
+                frmJob.filllist()
+                If frmJob.ShowDialog() <> DialogResult.OK Then
+                    MyFlashBox("הפעולה בוטלה", 1000)
+                    Exit Sub
+                End If
+            End If
+            Dim obj As Object = Nothing
+            For n As Integer = 1 To JobNum
+                If getdet(0) = jobArr(n, 1) Or getdet(0) = jobArr(n, 2) Then obj = Activator.CreateInstance(Type.GetType("Tavit64." & jobArr(n, 2)))
+            Next
+            If obj Is Nothing Then
+                Dim rptPath As String = Application.StartupPath & "\Personal\" & getdet(0)
+                If Not File.Exists(rptPath) Then
+                    CMsgBox("לא ניתן לטעון את הקובץ" & vbCrLf & rptPath)
+                    Exit Sub
+                End If
+                obj = New CrystalDecisions.CrystalReports.Engine.ReportDocument
+                obj.Load(rptPath)
+            End If
+            obj.SetDataSource(ds.Tables(0))
+            If AutoPrint Then
+                obj.PrintOptions.PrinterName = printerName
+                If GetPrinterBeforFormat Then
+                    Dim pd As New PrintDialog
+                    If pd.ShowDialog() <> DialogResult.OK Then Exit Sub
+                    obj.PrintOptions.PrinterName = pd.PrinterSettings.PrinterName
+                End If
+                obj.PrintToPrinter(CInt(getdet(2)), True, 0, 0)
+            Else
+                Dim frm As New frmCRViewer
+                frm.CrystalReportViewer1.ReportSource = obj
+                frm.ShowDialog()
+            End If
+        Catch ex As Exception
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
+        End Try
+    End Sub
+
     Public Sub LoadJobArr()
         ' Row 0 is left unused and layouts sit in rows 1 to JobNum. Column 1 holds the text shown
         ' to staff and column 2 the report name. A new layout needs JobNum raised and a matching
@@ -431,7 +497,7 @@ next0:
         jobArr(5, 2) = "Label_TAVIT_70_38"
 
         jobArr(6, 1) = "תוית 70-38 - 2 מדבקת ספר ואחת גב"
-        jobArr(6, 2) = "Label_TAVIT_70_38"
+        jobArr(6, 2) = "Label_TAVIT_70_38_3_in_1"
 
         jobArr(7, 1) = "תוית 10 חותמת"
         jobArr(7, 2) = "Label_TAVIT_10_stamp"

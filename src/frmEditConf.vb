@@ -1,4 +1,4 @@
-Imports Microsoft.VisualBasic.Compatibility
+Imports Microsoft.VisualBasic
 Friend Class frmEditConf
     Inherits System.Windows.Forms.Form
 

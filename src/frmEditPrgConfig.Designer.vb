@@ -17,7 +17,7 @@
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     Public ToolTip1 As System.Windows.Forms.ToolTip
-	Private ADOBind_Adodc2 As Microsoft.VisualBasic.Compatibility.VB6.MBindingCollection
+	Private ADOBind_Adodc2 As Microsoft.VisualBasic.Collection
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.

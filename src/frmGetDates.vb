@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
+Imports VB6 = Microsoft.VisualBasic.Strings
 
 Friend Class frmGetDates
 	Inherits System.Windows.Forms.Form
