@@ -197,7 +197,7 @@ Friend Class FrmDataGet
                     ' File.Copy throws when the target exists, so a second backup in the same
                     ' month gets a time stamp added to its name.
                     If IO.File.Exists(fileName) Then
-                        fileName = gbpath & "\backup_" & Format(Now(), "MM_YYYY") & Format(Now, "ddMMyyhhmmss") & ".mdb"
+                        fileName = gbpath & "\backup_" & Format(Now(), "MM_yyyy") & Format(Now, "ddMMyyhhmmss") & ".mdb"
                     End If
 
                     IO.File.Copy(dbPath & "\" & dbFileName, fileName)

@@ -185,7 +185,7 @@ Public Class frmAddData
                 End If
                 Try
                     Dim da As New OleDbDataAdapter("select * from DataXls where barcode1=?", cnString)
-                    da.SelectCommand.Parameters.AddWithValue("@barcode1", Barcode1.Text)
+                    da.SelectCommand.Parameters.AddWithValue("@barcode1", pref.Text & Barcode1.Text)
                     Dim ds As New DataSet
                     da.Fill(ds)
                     If ds.Tables(0).Rows.Count = 0 Then
@@ -469,7 +469,7 @@ Public Class frmAddData
 
                 Me.Close()
                 Dim b As String
-                b = Barcode1.Text
+                b = pref.Text & Barcode1.Text
                 Cursor = Cursors.Default
                 printOne(b)
             Else

@@ -31,10 +31,10 @@ Namespace Global.OnBarcode.Barcode
         Auto
     End Enum
 
-    Friend Module Draw
+    Friend Class ZXingDraw
         ' Draws data as format, modules x pixels wide, bars at least h pixels high, with margin
         ' (the quiet zone the readers need). font Nothing means no human-readable line.
-        Function Image(format As BarcodeFormat, data As String, x As Single, h As Integer, font As Font, margin As Integer, hints As EncodeHintType()) As Bitmap
+        Shared Function Image(format As BarcodeFormat, data As String, x As Single, h As Integer, font As Font, margin As Integer, hints As EncodeHintType()) As Bitmap
             Dim w As New BarcodeWriter With {.Format = format}
             w.Options = New Common.EncodingOptions With {.Margin = margin, .PureBarcode = font Is Nothing}
             For Each k In hints
@@ -47,13 +47,13 @@ Namespace Global.OnBarcode.Barcode
             Return w.Write(data)
         End Function
 
-        Function Bytes(b As Bitmap, f As ImageFormat) As Byte()
+        Shared Function Bytes(b As Bitmap, f As ImageFormat) As Byte()
             Using ms As New MemoryStream
                 b.Save(ms, If(f, ImageFormat.Png))
                 Return ms.ToArray()
             End Using
         End Function
-    End Module
+    End Class
 
     Public Class Linear
         Public Type As BarcodeType
@@ -71,9 +71,10 @@ Namespace Global.OnBarcode.Barcode
         Public Function drawBarcode() As Bitmap
             Dim f() = {BarcodeFormat.CODE_39, BarcodeFormat.CODE_39, BarcodeFormat.CODE_128, BarcodeFormat.CODE_128, BarcodeFormat.EAN_13, BarcodeFormat.UPC_A}
             Dim hints = If(Type = BarcodeType.CODE128B, {EncodeHintType.CODE128_FORCE_CODESET_B}, {})
-            Dim b = Draw.Image(f(Type), Data, X, CInt(Y), If(ShowText, TextFont, Nothing), 20, hints)
+            Dim b = ZXingDraw.Image(f(Type), Data, X, CInt(Y), If(ShowText, TextFont, Nothing), 20, hints)
+            ' Turned as a 32-bit copy: libgdiplus 6.1 crashes turning ZXing's 24-bit bitmaps.
+            If Rotate = Rotate.Rotate90 Then b = New Bitmap(b) : b.RotateFlip(RotateFlipType.Rotate90FlipNone)
             b.SetResolution(Resolution, Resolution)
-            If Rotate = Rotate.Rotate90 Then b.RotateFlip(RotateFlipType.Rotate90FlipNone)
             Return b
         End Function
 
@@ -82,7 +83,7 @@ Namespace Global.OnBarcode.Barcode
         End Sub
 
         Public Function drawBarcodeAsBytes() As Byte()
-            Return Draw.Bytes(drawBarcode(), Format)
+            Return ZXingDraw.Bytes(drawBarcode(), Format)
         End Function
     End Class
 
@@ -94,7 +95,7 @@ Namespace Global.OnBarcode.Barcode
         Public ImageFormat As ImageFormat
 
         Public Function drawBarcodeAsBytes() As Byte()
-            Return Draw.Bytes(Draw.Image(BarcodeFormat.DATA_MATRIX, Data, 4, 0, Nothing, 2, {}), ImageFormat)
+            Return ZXingDraw.Bytes(ZXingDraw.Image(BarcodeFormat.DATA_MATRIX, Data, 4, 0, Nothing, 2, {}), ImageFormat)
         End Function
     End Class
 
@@ -107,7 +108,7 @@ Namespace Global.OnBarcode.Barcode
         Public ImageFormat As ImageFormat
 
         Public Function drawBarcodeAsBytes() As Byte()
-            Return Draw.Bytes(Draw.Image(BarcodeFormat.QR_CODE, Data, X, 0, Nothing, 2, {}), ImageFormat)
+            Return ZXingDraw.Bytes(ZXingDraw.Image(BarcodeFormat.QR_CODE, Data, X, 0, Nothing, 2, {}), ImageFormat)
         End Function
     End Class
 
