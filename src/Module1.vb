@@ -64,6 +64,8 @@ nextt:
             CMsgBox("תקלה בקריאת קובץ הגדרות")
         End Try
 next0:
+        ' Backups go to the gb folder made above unless the settings name another.
+        If gbpath = "" Then gbpath = Application.StartupPath & "\gb"
         ' jobArr must be filled before PrintSticks matches layout names against it.
         LoadJobArr()
         Try
