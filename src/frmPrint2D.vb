@@ -170,8 +170,9 @@ Friend Class frmPrint2D
             Next i
 
             Cursor = Cursors.Arrow
-            ' Opening the folder path shows the new images in the shell's file browser.
-            Process.Start(godo)
+            ' Opening the folder path shows the new images in the desktop's file browser; where
+            ' no desktop opens it, the images are still written.
+            Try : Process.Start(godo) : Catch : End Try
             Me.Close()
 
         Catch ex As Exception
