@@ -36,17 +36,19 @@ Module ModuleXls
             fileds_num = Ds.Tables(0).Rows.Count
             Dim StartRow As Integer = Ds.Tables(0).Rows(0)("startRow")
             barcodeCol = Ds.Tables(0).Rows(0)("barcodeCol")
-            ' i takes doubleCol when that is positive; defCol takes doubleFix only when doubleCol
-            ' is not positive. Both stay 0 unless doubleRow is set.
+            ' With doubleRow, defCol 1 reads the copy count from sheet column i (doubleCol) and
+            ' defCol 2 makes i (doubleFix) copies. Both stay 0 otherwise.
             If Ds.Tables(0).Rows(0)("doubleRow") = True Then
                 ' if there are double items
                 If Ds.Tables(0).Rows(0)("doubleCol") > 0 Then
                     ' the amount of cols is in the xls
                     i = Ds.Tables(0).Rows(0)("doubleCol")
+                    defCol = 1
                 Else
                     ' the amount of cols is constant
                     If Ds.Tables(0).Rows(0)("doubleFix") > 0 Then
-                        defCol = Ds.Tables(0).Rows(0)("doubleFix")
+                        i = Ds.Tables(0).Rows(0)("doubleFix")
+                        defCol = 2
                     End If
                 End If
             End If
@@ -215,8 +217,9 @@ Module ModuleXls
                     print1(excel(i, 2)) = Mid(printArr(i), 1, 50)
                 End If
             Next
+            ' With copies, the last mapped field holds the copy's number.
             If CopyL > 0 Then
-                print1(excel(i, 2)) = lineNum
+                print1(excel(FiledsNum, 2)) = lineNum
             End If
             ' Linear serves the 1D types. DataMatrix and QR use their own classes. For any other
             ' BarcodeSug value barcodePic is left unset.

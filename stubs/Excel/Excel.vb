@@ -106,7 +106,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Friend Function Text(row As Integer, column As Integer) As String
             Dim cells As SortedDictionary(Of Integer, Object) = Nothing
             Dim value As Object = Nothing
-            If Rows.TryGetValue(row, cells) AndAlso cells.TryGetValue(column, value) AndAlso value IsNot Nothing Then Return CStr(value)
+            If Rows.TryGetValue(row, cells) AndAlso cells.TryGetValue(column, value) Then Return Convert.ToString(value)
             Return ""
         End Function
     End Class
