@@ -438,6 +438,7 @@ next0:
                 frmJob.todo = "get"
                 frmJob.showQty = showQty
                 frmJob.filllist()
+                frmJob.Qty.Text = qty
                 If frmJob.ShowDialog() <> DialogResult.OK Then
                     MyFlashBox("הפעולה בוטלה", 1000)
                     Exit Sub

@@ -464,12 +464,12 @@ Public Class frmAddData
                 End Try
             Next
             ' Printing happens only for a single record. The form closes first, and the barcode is
-            ' read afterwards from the still-existing control.
+            ' read afterwards from the still-existing controls, with the prefix it was saved with.
             If printAfterNewOne And q = 1 Then
 
                 Me.Close()
                 Dim b As String
-                b = Barcode1.Text
+                b = pref.Text & Barcode1.Text
                 Cursor = Cursors.Default
                 printOne(b)
             Else

@@ -10,9 +10,9 @@ Friend Class frmChosseJobFile
 	Sub filllist1()
 		Dim foo As String
 		Dim files As String()
-		files = IO.Directory.GetFiles(Application.StartupPath & "\Personal", "*.RPT", IO.SearchOption.TopDirectoryOnly)
+		files = IO.Directory.GetFiles(Application.StartupPath & "\Personal", "*.*", IO.SearchOption.TopDirectoryOnly)
 		For Each foo In files
-			lstJobs.Items.Add(System.IO.Path.GetFileName(foo))
+			If UCase(foo).EndsWith(".RPT") Then lstJobs.Items.Add(System.IO.Path.GetFileName(foo))
 		Next foo
         Qty.Text = DefaultQty
     End Sub
