@@ -13,6 +13,7 @@ Public Class PrintingTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         AutoPrint = False : DefaultJob = "" : gm = False : printAfterNewOne = False : NumeratorPrefix = ""
+        If Directory.Exists(Path.Combine(Dir, "Personal")) Then Directory.Delete(Path.Combine(Dir, "Personal"), True)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             f.Dispose()
         Next
