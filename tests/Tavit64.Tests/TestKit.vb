@@ -27,6 +27,7 @@ Public Module TestKit
             f.Dispose()
         Next
         Messages.Clear() : Inputs.Clear() : AnswerYes = True
+        readConfFile(New StreamReader(New MemoryStream())) : gm = False : DefaultQty = 1
         Dim db As String = Path.Combine(Dir, "ValrebexBooks.mdb")
         File.Delete(db)
         File.Delete(Path.Combine(Dir, "Conf.DAT"))
