@@ -114,11 +114,11 @@ Friend Class frmEditConf
             If commOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 If commOpen.FileName <> "" Then
                     If FileExists((commOpen.FileName)) Then
-                        ' Splitting at the last backslash leaves the folder with no trailing
-                        ' backslash: "C:\Data\tavit.mdb" gives "C:\Data" and "tavit.mdb". The
-                        ' connection string and the reopen below rely on that form.
-                        path.Text = commOpen.FileName.Substring(0, commOpen.FileName.LastIndexOf("\"))
-                        FileName.Text = commOpen.FileName.Substring(commOpen.FileName.LastIndexOf("\") + 1)
+                        ' The folder comes with no trailing separator: "C:\Data\tavit.mdb" gives
+                        ' "C:\Data" and "tavit.mdb". The connection string and the reopen below
+                        ' rely on that form.
+                        path.Text = IO.Path.GetDirectoryName(commOpen.FileName)
+                        FileName.Text = IO.Path.GetFileName(commOpen.FileName)
                     Else
                         CMsgBox("שם הקובץ לא חוקי")
                     End If
@@ -428,6 +428,8 @@ Friend Class frmEditConf
             Dim G As New frmAdmin
             G.databind()
             G.ShowDialog()
+            ' A new admin password is in force at once.
+            Call GetPrgConf()
         Else
             IMsgBox("הפעולה בוטלה")
         End If

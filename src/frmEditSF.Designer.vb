@@ -20,9 +20,7 @@ Partial Class frmEditSF
         Me.cmdCancel = New System.Windows.Forms.Button
         Me.SuspendLayout()
         Me.cmdOk.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.cmdOk.Text = "אישור"
         Me.cmdCancel.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.cmdCancel.Text = "ביטול"
         Me.cmdOk.Text = "בחר תמונה"
         Me.cmdCancel.Text = "סגור"
         Me.PictureBox1.Dock = System.Windows.Forms.DockStyle.Fill

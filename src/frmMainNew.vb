@@ -32,8 +32,9 @@ Friend Class frmMainNew
 
     Private Sub frmMainNew_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetMainMenu()
-        If firstScreen = "רשימה" Then MenuDataList_Click(Me, e)
-        If firstScreen = "נומרטור" Then MenuNumerator_Click(Me, e)
+        ' After the start's own screen, so that the first screen is the one in front.
+        If firstScreen = "רשימה" Then BeginInvoke(New EventHandler(AddressOf MenuDataList_Click), Me, e)
+        If firstScreen = "נומרטור" Then BeginInvoke(New EventHandler(AddressOf MenuNumerator_Click), Me, e)
     End Sub
 
     ''' <summary>
