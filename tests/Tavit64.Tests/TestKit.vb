@@ -11,6 +11,8 @@ Public Module TestKit
     Public ReadOnly Inputs As New Queue(Of String)
     ''' <summary>Answer to MsgBox questions: True clicks Yes.</summary>
     Public AnswerYes As Boolean = True
+    ''' <summary>What to do in the next other modal windows (fill them, click); with none queued they are closed.</summary>
+    Public ReadOnly Acts As New Queue(Of Action(Of Form))
     Private WithEvents Ticker As New Timer With {.Interval = 30}
 
     Public ReadOnly Property Dir As String
@@ -20,26 +22,36 @@ Public Module TestKit
     End Property
 
     ''' <summary>
-    ''' A fresh database and settings, then what Main does after nextt.
+    ''' A fresh database, a Conf.DAT that names it and holds no other settings, then Restart.
     ''' </summary>
     Public Sub Start(Optional ByVal sql As String = "")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
-        Messages.Clear() : Inputs.Clear() : AnswerYes = True
+        Messages.Clear() : Inputs.Clear() : Acts.Clear() : AnswerYes = True
         Dim db As String = Path.Combine(Dir, "ValrebexBooks.mdb")
         File.Delete(db)
-        File.Delete(Path.Combine(Dir, "Conf.DAT"))
         Using cn As New SqliteConnection("Data Source=" & db)
             cn.Open()
             Using cmd As New SqliteCommand(File.ReadAllText(FindUp("src/schema.sql")) & sql, cn)
                 cmd.ExecuteNonQuery()
             End Using
         End Using
-        Module1.dbPath = Dir & "\ValrebexBooks.mdb"
-        dbFileName = Mid(dbPath, InStrRev(dbPath, "\") + 1) : dbPath = Left(dbPath, InStrRev(dbPath, "\") - 1)
-        cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & "\" & dbFileName & ";Persist Security Info=False"
+        File.WriteAllText(Path.Combine(Dir, "Conf.DAT"), Dir & "\ValrebexBooks.mdb" & vbCrLf)
+        Restart()
+    End Sub
+
+    ''' <summary>
+    ''' What Main does after nextt, on the Conf.DAT and database there are.
+    ''' </summary>
+    Public Sub Restart()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Using fil As New StreamReader(Path.Combine(Dir, "Conf.DAT"), System.Text.Encoding.Default)
+            dbPath = fil.ReadLine
+            readConfFile(fil)
+        End Using
         LoadJobArr()
+        dbFileName = Mid(dbPath, InStrRev(dbPath, "\") + 1) : dbPath = Left(dbPath, Math.Max(InStrRev(dbPath, "\") - 1, 0))
+        cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & "\" & dbFileName & ";Jet OLEDB:Database Password=<DB_PASSWORD>;Persist Security Info=False"
         GetPrgConf()
         LoadLblConf()
         UpdateNewCopyTbl()
@@ -79,8 +91,8 @@ Public Module TestKit
     ''' with AnswerYes.
     ''' </summary>
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not f.Modal Then Continue For
+        Dim open As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+        For Each f As Form In open
             If TypeOf f Is frmMsgbox Then
                 Messages.Add(CType(f, frmMsgbox).msg.Text)
                 f.Close()
@@ -92,5 +104,15 @@ Public Module TestKit
                 f.DialogResult = If(AnswerYes, DialogResult.Yes, DialogResult.No)
             End If
         Next
+        ' Any other modal window on top gets the next of Acts (after this tick, so the dialogs it
+        ' opens are answered too), or is closed.
+        Dim top As Form = open.LastOrDefault
+        If top Is Nothing OrElse TypeOf top Is frmMsgbox OrElse TypeOf top Is frmInputBox OrElse top.GetType.Name = "MessageBoxForm" Then Exit Sub
+        If Acts.Count > 0 And Not TypeOf top Is frmFlashBox Then
+            Dim act As Action(Of Form) = Acts.Dequeue()
+            top.BeginInvoke(Sub() act(top))
+        Else
+            top.Close()
+        End If
     End Sub
 End Module
