@@ -4,12 +4,7 @@ Public Class RecordTests
     ''' closes it if act left it open.
     ''' </summary>
     Private Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault
-                                If f IsNot Nothing AndAlso f.Visible Then tm.Stop() : act(f) : If f.Visible Then f.Close()
-                            End Sub
-        tm.Start()
+        Acts.Enqueue(Sub(f) act(CType(f, T)))
     End Sub
 
     Private Function OpenList() As FrmDataGet
@@ -203,10 +198,12 @@ Public Class RecordTests
     Public Sub BookCopiesAreShownWhenTheProgramStarts()
         Start("INSERT INTO new_copy VALUES ('12', '3', '12-3', 'Author', '123', 'Book', 'Subject');")
         Dim shown As Object = Nothing
-        WhenShown(Of FrmData)(Sub(f)
-                                  shown = f.DataGridView1.Rows(0).Cells("title").Value
-                                  MainForm.Close()
-                              End Sub)
+        Dim tm As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler tm.Tick, Sub()
+                                tm.Stop()
+                                shown = MainForm.MdiChildren.OfType(Of FrmData).Single.DataGridView1.Rows(0).Cells("title").Value
+                                MainForm.Close()
+                            End Sub
         MainForm.MenuDataData_Click(MainForm.MenuDataData, EventArgs.Empty)
         Assert.Equal("Book", shown)
     End Sub
