@@ -72,12 +72,15 @@ Friend Class frmDataHHH
     End Sub
     ''' <summary>
     ''' Loads the query result into dt and shows it. On failure the message is shown and the grid
-    ''' keeps its previous source.
+    ''' keeps its previous source. values fill the parameters @p0, @p1 ... of str.
     ''' </summary>
-    Public Function DataBind(ByVal str As String, ByVal tbl As String) As Boolean
+    Public Function DataBind(ByVal str As String, ByVal tbl As String, ByVal ParamArray values() As Object) As Boolean
         Dim cn As SqlConnection
         cn = New SqlConnection(cnSqlString)
         Dim cmd As New SqlCommand(str, cn)
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("@p" & cmd.Parameters.Count, v)
+        Next
         Try
             cn.Open()
             Dim rd As SqlDataReader = cmd.ExecuteReader()
@@ -704,9 +707,6 @@ Friend Class frmDataHHH
             frm.Doc = Doc
             frm.DocHead = False
             frm.Label1.Text = ("בחירת שורות להדפסה") & " - תעודה " & DocNumber
-            ' Data is bound before Show, so the single-row auto-tick is already done when the form
-            ' appears.
-            frm.DataBind(Sql, "Stock")
             frm.DataGridView1.Columns(0).Visible = True
             frm.cmdFilter.Enabled = False
             frm.cmdByNum.Enabled = False
@@ -723,6 +723,9 @@ Friend Class frmDataHHH
             myTabPag.Show()
             frm.tabPag = myTabPag
             frm.Show()
+            ' Data is bound after Show: showing the form binds the grid anew, which drops a tick
+            ' set before.
+            frm.DataBind(Sql, "Stock")
             MainForm.TabControl1.SelectedTab = myTabPag
         Catch ex As Exception
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)

@@ -109,10 +109,44 @@ Friend Class frmMainNew
         frm.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' The ERP items that frmFindDataHHH asks for, to tick and print.
+    ''' </summary>
     Private Sub MenuHHHItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuHHHItems.Click
+        y_n = ""
+        Dim f As New frmFindDataHHH
+        f.ShowDialog()
+        If y_n <> "yes" Then Exit Sub
+        Dim sql As String = "SELECT ItemKey, ItemName, BarCode, Price, Localization FROM Items"
+        If getdet(0) <> "all" Then sql = sql & " WHERE " & getdet(0)
+        Dim frm As New frmDataHHH
+        frm.Doc = "0"
+        frm.DataGridView1.Columns(0).Visible = True
+        frm.cmdFilter.Enabled = False
+        frm.cmdByNum.Enabled = False
+        OpenInTab(frm, MenuHHHItems.Text)
+        frm.DataBind(sql, "Items")
     End Sub
 
+    ''' <summary>
+    ''' The ERP document headers of the type picked in frmGridTwoFsql; a double-click opens a document's lines.
+    ''' </summary>
     Private Sub MenuHHHDocs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuHHHDocs.Click
+        y_n = ""
+        Dim g As New frmGridTwoFsql(0, "DocumentTypes", "DocumentID", "descr", MenuHHHDocs.Text, "DocumentID")
+        g.GridAction = CellDoubleClickAction.GetRec
+        g.subrefresh()
+        g.ShowDialog()
+        If y_n <> "yes" Then Exit Sub
+        Dim frm As New frmDataHHH
+        frm.Doc = getdet(0)
+        frm.DocHead = True
+        frm.cmdSelectAll.Visible = False
+        frm.cmdClear.Visible = False
+        frm.cmdPrintOne.Visible = False
+        frm.cmdPrintByQty.Visible = False
+        OpenInTab(frm, getdet(1))
+        frm.DataBind("SELECT ID, DocumentID, DocNumber, AccountKey, AccountName, ValueDate FROM Stock WHERE DocumentID=@p0 ORDER BY DocNumber", "Stock", getdet(0))
     End Sub
 
     Private Sub MenuConf_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuConf.Click

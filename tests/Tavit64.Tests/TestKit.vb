@@ -11,6 +11,8 @@ Public Module TestKit
     Public ReadOnly Inputs As New Queue(Of String)
     ''' <summary>Answer to MsgBox questions: True clicks Yes.</summary>
     Public AnswerYes As Boolean = True
+    ''' <summary>Called with each other open dialog, to fill and close it.</summary>
+    Public OnDialog As Action(Of Form)
     Private WithEvents Ticker As New Timer With {.Interval = 30}
 
     Public ReadOnly Property Dir As String
@@ -26,7 +28,7 @@ Public Module TestKit
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             f.Dispose()
         Next
-        Messages.Clear() : Inputs.Clear() : AnswerYes = True
+        Messages.Clear() : Inputs.Clear() : AnswerYes = True : OnDialog = Nothing
         Dim db As String = Path.Combine(Dir, "ValrebexBooks.mdb")
         File.Delete(db)
         File.Delete(Path.Combine(Dir, "Conf.DAT"))
@@ -88,8 +90,10 @@ Public Module TestKit
                 Dim b As frmInputBox = f
                 If Inputs.Count > 0 Then b.Text1.Text = Inputs.Dequeue() : b.cmdOk.PerformClick() Else b.cmdCancel.PerformClick()
             ElseIf f.GetType.Name = "MessageBoxForm" Then
-                Messages.Add(f.Controls.Cast(Of Control).Select(Function(c) c.Text).FirstOrDefault(Function(s) s.Length > 8))
+                Messages.Add(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.DialogResult = If(AnswerYes, DialogResult.Yes, DialogResult.No)
+            ElseIf OnDialog IsNot Nothing Then
+                OnDialog(f)
             End If
         Next
     End Sub
