@@ -102,7 +102,7 @@ Public Module TestKit
                 Dim b As frmInputBox = f
                 If Inputs.Count > 0 Then b.Text1.Text = Inputs.Dequeue() : b.cmdOk.PerformClick() Else b.cmdCancel.PerformClick()
             ElseIf f.GetType.Name = "MessageBoxForm" Then
-                Messages.Add(f.Controls.Cast(Of Control).Select(Function(c) c.Text).FirstOrDefault(Function(s) s.Length > 8))
+                Messages.Add(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.DialogResult = If(AnswerYes, DialogResult.Yes, DialogResult.No)
             End If
         Next
