@@ -83,12 +83,6 @@ Namespace Global.System.Data.OleDb
             Return Cmd.ExecuteNonQuery()
         End Function
 
-        Public Function ExecuteScalar() As Object
-            Cmd.CommandText = CommandText
-            Cmd.Connection = Connection.Cn
-            Return Cmd.ExecuteScalar()
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
             Cmd.Dispose()
         End Sub
