@@ -12,7 +12,6 @@ Public Class PrintingTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        AutoPrint = False : DefaultJob = "" : gm = False : printAfterNewOne = False : NumeratorPrefix = ""
         If Directory.Exists(Path.Combine(Dir, "Personal")) Then Directory.Delete(Path.Combine(Dir, "Personal"), True)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             f.Dispose()
