@@ -13,6 +13,10 @@ Friend Class frmEditDataRecXls
         Dim cb As New OleDbCommandBuilder(da)
         da.Fill(ds, "DataXls")
         DataGridView1.DataSource = ds.Tables("DataXls")
+    End Sub
+
+    ' Showing the dialog binds the grid anew: the key and image columns are hidden after each binding.
+    Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
         For Each c As DataGridViewColumn In DataGridView1.Columns
             c.Visible = c.ValueType IsNot GetType(Byte()) And c.Name <> "LineID"
         Next

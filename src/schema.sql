@@ -6,7 +6,9 @@ CREATE VIEW SeeDataXls AS SELECT * FROM DataXls;
 CREATE TABLE new_copy (first_num TEXT, second_num TEXT, united_num TEXT, spk TEXT, barcode TEXT, name TEXT, subject TEXT);
 CREATE TABLE NewCopyTmp (ID INTEGER PRIMARY KEY AUTOINCREMENT, first_num TEXT, second_num TEXT, united_num TEXT, spk TEXT,
   barcode TEXT, name TEXT, subject TEXT, BarcodePic BLOB, LogoPic BLOB);
-CREATE VIEW SeeNewCopy AS SELECT * FROM NewCopyTmp;
+CREATE VIEW SeeNewCopy AS SELECT t.ID, t.first_num, t.second_num, t.united_num,
+  (SELECT n.spk FROM new_copy n WHERE n.barcode = t.barcode) AS spk, t.barcode, t.name, t.subject, t.BarcodePic, t.LogoPic
+  FROM NewCopyTmp t;
 CREATE TABLE xlsConf (ID INTEGER PRIMARY KEY AUTOINCREMENT, hebName TEXT, colNum INTEGER, filedName TEXT, startRow INTEGER DEFAULT 2,
   barcodeCol INTEGER DEFAULT 1, doubleRow BOOLEAN DEFAULT 0, doubleCol INTEGER DEFAULT 0, doubleFix INTEGER DEFAULT 0);
 CREATE TABLE PrgConf (ID INTEGER PRIMARY KEY, CustomerName TEXT, HasExpert BOOLEAN, HasShekel BOOLEAN, Has2D BOOLEAN, hasData BOOLEAN,

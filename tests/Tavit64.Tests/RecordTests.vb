@@ -129,11 +129,15 @@ Public Class RecordTests
         Start("INSERT INTO DataXls (Barcode1, f1, f2) VALUES ('7', '7', 'old');")
         Dim see As frmSeeData = OpenRecord()
         Assert.Equal("old", see.f2.Text)
+        Dim shown As String() = Nothing
         WhenShown(Of frmEditDataRecXls)(Sub(f)
+                                            shown = f.DataGridView1.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.Name).ToArray
                                             f.DataGridView1.Rows(0).Cells("f2").Value = "new"
                                             f.cmdOk.PerformClick()
                                         End Sub)
         see.cmdUpdate.PerformClick()
+        Assert.Equal("Barcode1", shown(0))
+        Assert.DoesNotContain("LineID", shown)
         Assert.Equal("new", see.f2.Text)
         Assert.Equal("new", Rows("select f2 from DataXls")(0)(0))
         Assert.Empty(Messages)
@@ -197,14 +201,15 @@ Public Class RecordTests
     <Fact>
     Public Sub BookCopiesAreShownWhenTheProgramStarts()
         Start("INSERT INTO new_copy VALUES ('12', '3', '12-3', 'Author', '123', 'Book', 'Subject');")
-        Dim shown As Object = Nothing
+        Dim shown As Object() = Nothing
         Dim tm As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler tm.Tick, Sub()
                                 tm.Stop()
-                                shown = MainForm.MdiChildren.OfType(Of FrmData).Single.DataGridView1.Rows(0).Cells("title").Value
+                                Dim row As DataGridViewRow = MainForm.MdiChildren.OfType(Of FrmData).Single.DataGridView1.Rows(0)
+                                shown = {row.Cells("title").Value, row.Cells("Author").Value}
                                 MainForm.Close()
                             End Sub
         MainForm.MenuDataData_Click(MainForm.MenuDataData, EventArgs.Empty)
-        Assert.Equal("Book", shown)
+        Assert.Equal({"Book", "Author"}, shown)
     End Sub
 End Class
