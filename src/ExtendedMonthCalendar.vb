@@ -23,8 +23,10 @@ Public Class ExtendedMonthCalendar
             Else
                 ' DoubleClickTime is in milliseconds and ticks are 100 ns, so it is multiplied by
                 ' 10000; 500 ms gives 5,000,000 ticks.
+                ' A late press starts a new count as the first press.
                 If Now.Ticks - Me.m_FirstClick > SystemInformation.DoubleClickTime * 10000 Then
-                    Me.m_NumClicks = 0
+                    Me.m_FirstClick = Now.Ticks
+                    Me.m_NumClicks = 1
                 Else
                     Me.m_NumClicks += 1
                 End If

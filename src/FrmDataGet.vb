@@ -53,6 +53,8 @@ Friend Class FrmDataGet
         Me.Close()
     End Sub
     Sub DataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        ' A double-click on a header picks no row.
+        If e.RowIndex < 0 Then Exit Sub
         Try
             If GridAction = CellDoubleClickAction.GetRec Then
                 ' Cells(0) is the hidden LineID column. Cells are indexed by column, not display
@@ -131,6 +133,8 @@ Friend Class FrmDataGet
                     ' Quotes are doubled so the typed value cannot end the SQL string literal.
                     Dim sqlStr As String = "update DataXls Set f7='" & Replace(y_n, "'", "''") & "'"
                     ExecuteData(sqlStr, "")
+                    DataBind1(lastSqlStr)
+                    Me.Label1.Text = OrgLblHead
                 Else
                     ' Takes at most 1000 characters of the where clause. Any order by part is cut
                     ' off because an update statement cannot carry it.
@@ -163,6 +167,8 @@ Friend Class FrmDataGet
                 If n <= 0 Then
                     Dim sqlStr As String = "update DataXls Set f8='" & Replace(y_n, "'", "''") & "'"
                     ExecuteData(sqlStr, "")
+                    DataBind1(lastSqlStr)
+                    Me.Label1.Text = OrgLblHead
                 Else
                     Dim whr As String = Mid(lastSqlStr, n, 1000)
                     n = InStr(whr, "order")
@@ -189,7 +195,7 @@ Friend Class FrmDataGet
                 ' Only the exact text 1234 lets the delete go ahead. Anything else cancels.
                 If y_n = "1234" Then
                     Dim bkDbPath As String
-                    bkDbPath = gbpath & "\data" & Format(Now, "ddMMyyyyhhmmss") & ".mdb"
+                    bkDbPath = gbpath & "\data" & Format(Now, "ddMMyyyyHHmmss") & ".mdb"
                     ' If this copy fails, the exception skips the delete.
                     FileCopy(dbPath & "\" & dbFileName, bkDbPath)
 
@@ -197,7 +203,7 @@ Friend Class FrmDataGet
                     ' File.Copy throws when the target exists, so a second backup in the same
                     ' month gets a time stamp added to its name.
                     If IO.File.Exists(fileName) Then
-                        fileName = gbpath & "\backup_" & Format(Now(), "MM_yyyy") & Format(Now, "ddMMyyhhmmss") & ".mdb"
+                        fileName = gbpath & "\backup_" & Format(Now(), "MM_yyyy") & Format(Now, "ddMMyyHHmmss") & ".mdb"
                     End If
 
                     IO.File.Copy(dbPath & "\" & dbFileName, fileName)

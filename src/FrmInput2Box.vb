@@ -55,13 +55,14 @@ Public Class FrmInput2Box
 				If Text1.SelectionLength > 0 Then
 					Text1.Text = ""
 				End If
-				' Example: "12.3" accepts one more digit and "12.34" none; with no point, "123456"
-				' blocks a seventh.
-				Dim Zeros As Integer = InStr(Text1.Text, ".")
+				' The text as it would be with the digit at the caret: "12.3" accepts one more
+				' decimal and "12.34" none, while a seventh whole digit is blocked wherever it goes.
+				Dim NewText As String = Text1.Text.Insert(Text1.SelectionStart, e.KeyChar)
+				Dim Zeros As Integer = InStr(NewText, ".")
 				If Zeros > 0 Then
-					If Len(Mid(Text1.Text, Zeros + 1)) >= 2 Then e.Handled = True
+					If Len(Mid(NewText, Zeros + 1)) > 2 Or Zeros > 7 Then e.Handled = True
 				Else
-					If Len(Text1.Text) >= 6 Then e.Handled = True
+					If Len(NewText) > 6 Then e.Handled = True
 				End If
 				
 			End If

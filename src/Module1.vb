@@ -135,8 +135,8 @@ next0:
 
     End Sub
     Public Sub InsertNewRow(ByVal det() As String)
+        Dim cn As New OleDbConnection
         Try
-            Dim cn As New OleDbConnection
             Dim ds As DataSet = New DataSet
             cn.ConnectionString = cnString
             cn.Open()
@@ -179,6 +179,7 @@ next0:
             ada.Update(ds, "NewCopyTmp")
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

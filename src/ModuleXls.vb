@@ -17,6 +17,8 @@ Module ModuleXls
     ''' first row supplies startRow, barcodeCol and the copy settings.
     ''' </summary>
     Public Sub ReadXlsToMdb(ByVal fileName As String, ByVal hebName As String)
+        Dim frmWait As frmFlashBox = Nothing
+        Dim excelProcess As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             Dim i As Long = 0
             Dim defCol As Integer = 0
@@ -63,12 +65,12 @@ Module ModuleXls
             Da.Dispose()
             ' print is also indexed from 1 to fileds_num, the same as excel.
             Dim print() As String = New String(fileds_num + 2) {}
-            Dim frmWait As frmFlashBox = New frmFlashBox()
+            frmWait = New frmFlashBox()
             Dim intX As Long
             frmWait.Timer1.Enabled = False
             frmWait.Show()
             frmWait.Refresh()
-            Dim excelProcess = New Microsoft.Office.Interop.Excel.Application
+            excelProcess = New Microsoft.Office.Interop.Excel.Application
             excelProcess.Visible = True
             excelProcess.Workbooks.Open(fileName)
             excelProcess.Visible = False
@@ -162,12 +164,18 @@ Module ModuleXls
             excelProcess.Quit()
             excelProcess = Nothing
             If Module1.DeleteXls = True Then
-                ' The PrevXls folder must already exist. If it does not, File.Move throws, the
-                ' handler below shows the message and the wait window is not unloaded.
-                File.Move((fileName), Application.StartupPath & "\PrevXls\xls" & Format(Now, "ddMMyyhhmmss") & ".bak")
+                ' The PrevXls folder must already exist. If it does not, File.Move throws and the
+                ' handler below shows the message.
+                File.Move((fileName), Application.StartupPath & "\PrevXls\xls" & Format(Now, "ddMMyyHHmmss") & ".bak")
             End If
             frmWait.unload_s()
         Catch ex As Exception
+            ' Excel and the wait window are closed whatever step failed.
+            If excelProcess IsNot Nothing Then
+                excelProcess.Workbooks.Close()
+                excelProcess.Quit()
+            End If
+            If frmWait IsNot Nothing Then frmWait.unload_s()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
@@ -176,8 +184,8 @@ Module ModuleXls
     ''' so the caller goes on with the next copy or row.
     ''' </summary>
     Public Sub Save_Rec(ByVal BarStr As String, ByVal printArr() As String, ByVal FiledsNum As Integer, ByVal CopyL As Long, ByVal lineNum As Integer)
+        Dim Db As New OleDbConnection
         Try
-            Dim Db As New OleDbConnection
             Dim Ds As New DataSet
             Dim CommandBuilder As OleDbCommandBuilder
             Db.ConnectionString = Share_Module.cnString
@@ -203,7 +211,10 @@ Module ModuleXls
                 BarStr = Mid(BarStr, 1, 12)
                 BarStr = BarStr.PadLeft(12, "0")
                 BarStr = BarStr & CalcCheckSumEan13(BarStr)
-                printArr(barcodeCol) = BarStr
+                ' The field read from the barcode column gets the full code.
+                For j As Integer = 1 To FiledsNum
+                    If CInt(excel(j, 1)) = barcodeCol Then printArr(j) = BarStr
+                Next
             End If
             Dim print1 As DataRow
             print1 = Ds.Tables("DataXls").NewRow
@@ -414,6 +425,7 @@ Module ModuleXls
             Da.Update(Ds, "DataXls")
             Db.Close()
         Catch ex As Exception
+            Db.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

@@ -69,6 +69,18 @@ Module Share_Module
         End Try
     End Function
 
+    ''' <summary>
+    ''' The admin password as Configurations keeps it: "salt:hash" in base64, the hash PBKDF2
+    ''' (SHA-256). With the salt of a kept value, the same password gives that value again.
+    ''' </summary>
+    Public Function HashPass(ByVal pass As String, Optional ByVal kept As String = "") As String
+        Dim salt(15) As Byte
+        If InStr(kept, ":") > 0 Then salt = Convert.FromBase64String(Split(kept, ":")(0)) Else Security.Cryptography.RandomNumberGenerator.Create.GetBytes(salt)
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(pass, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
+
     Public Function FileExists(ByVal path As String) As Boolean
         Return IO.File.Exists(path)
     End Function

@@ -175,8 +175,7 @@ Public Class frmAddData
 
             End If
             ' A barcode that already exists still uses up one pass of the loop, so a series of q
-            ' may insert fewer than q rows. With a single record, a duplicate ends the loop
-            ' without inserting anything.
+            ' may insert fewer than q rows. A single record that already exists is refused.
             For i = 1 To q
                 If q > 1 Then
                     ' For a series, the encoded data carries the prefix, just as the stored
@@ -195,14 +194,19 @@ Public Class frmAddData
                         ds.Dispose()
                         da.Dispose()
                         If q > 1 Then
+                            ' An EAN-13 series counts on the 12 digits and gets a new check digit.
+                            If Mid(BarcodeSug, 1, 6) = "Ean-13" Then Barcode1.Text = Mid(Barcode1.Text, 1, 12) : l = 12
                             Barcode1.Text = CLng(Barcode1.Text) + 1
                             If Len(Barcode1.Text) < l Then
                                 Barcode1.Text = Barcode1.Text.PadLeft(l, "0")
                             End If
+                            If Mid(BarcodeSug, 1, 6) = "Ean-13" Then Barcode1.Text = Barcode1.Text & CalcCheckSumEan13(Barcode1.Text)
                             Continue For
 
                         End If
-                        Exit For
+                        CMsgBox("ברקוד קיים")
+                        Barcode1.Focus()
+                        Exit Sub
                     End If
                 Catch ex As Exception
                     Cursor = Cursors.Default
@@ -213,10 +217,10 @@ Public Class frmAddData
 
                 ' The full-table select gives the schema for NewRow. OleDbCommandBuilder derives
                 ' the INSERT that da.Update runs from this same select.
+                Dim cn As New OleDbConnection
                 Try
 
                     Cursor = Cursors.WaitCursor
-                    Dim cn As New OleDbConnection
                     Dim ds As New DataSet
                     cn.ConnectionString = cnString
                     cn.Open()
@@ -452,13 +456,16 @@ Public Class frmAddData
                     ' CLng throws once the value leaves the Long range. The catch then ends the
                     ' run, and rows already inserted stay in the table.
                     If q > 1 Then
-                        If Mid(BarcodeSug, 1, 6) = "Ean-13" Then Barcode1.Text = Mid(Barcode1.Text, 1, 20)
+                        If Mid(BarcodeSug, 1, 6) = "Ean-13" Then Barcode1.Text = Mid(Barcode1.Text, 1, 12) : l = 12
                         Barcode1.Text = CLng(Barcode1.Text) + 1
                         If Len(Barcode1.Text) < l Then
                             Barcode1.Text = Barcode1.Text.PadLeft(l, "0")
                         End If
+                        If Mid(BarcodeSug, 1, 6) = "Ean-13" Then Barcode1.Text = Barcode1.Text & CalcCheckSumEan13(Barcode1.Text)
                     End If
                 Catch ex As Exception
+                    cn.Close()
+                    Cursor = Cursors.Default
                     CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
                     Exit Sub
                 End Try
@@ -548,11 +555,11 @@ Public Class frmAddData
                     ' already exists, a timestamp is added to the new name.
                     If y_n = "1234" Then
                         Dim s, s2 As String
-                        s = gbpath & "\data" & Format(Now, "ddMMyyyyhhmmss") & ".mdb"
+                        s = gbpath & "\data" & Format(Now, "ddMMyyyyHHmmss") & ".mdb"
                         FileCopy(dbPath & "\" & dbFileName, s)
                         s2 = gbpath & "\backup_" & Format(Now, "MM_yyyy") & ".mdb"
                         If File.Exists(s2) Then
-                            s2 = gbpath & "\backup_" & Format(Now, "MM_yyyy") & Format(Now, "ddMMyyhhmmss") & ".mdb"
+                            s2 = gbpath & "\backup_" & Format(Now, "MM_yyyy") & Format(Now, "ddMMyyHHmmss") & ".mdb"
                         End If
                         File.Copy(dbPath & "\" & dbFileName, s2)
                         If Not File.Exists(s2) Then

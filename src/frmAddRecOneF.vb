@@ -44,8 +44,9 @@ Friend Class frmAddRecOneF
         Me.Close()
         Exit Sub
 
-' Any failure ends here with no message and the form still open.
+' Any failure ends here with its message and the form still open.
 ErrorHandler:
+        CMsgBox("התקלה הבאה אירעה" & vbCrLf & Err.Description)
         Exit Sub
 
     End Sub

@@ -42,7 +42,7 @@ Public Class frmAddRecTwoF
             Exit Sub
         End If
 
-        ' Only the duplicate lookup is guarded. An error here is shown and the form stays open.
+        ' An error in the duplicate lookup is shown and the form stays open.
         Try
             If FrmCnString = "" Then
                 FrmCnString = Share_Module.cnString
@@ -74,28 +74,34 @@ Public Class frmAddRecTwoF
         cn = New OleDbConnection
         ds = New DataSet
 
+        ' A failed insert is shown, its connection closed, and the form stays open.
+        Try
+            cn.ConnectionString = FrmCnString
+            cn.Open()
 
-        cn.ConnectionString = FrmCnString
-        cn.Open()
+            sSql = "SELECT * FROM " & tblName
 
-        sSql = "SELECT * FROM " & tblName
+            adf = New OleDbDataAdapter(sSql, cn)
+            ' Fill gives the table its columns so NewRow below has them, and it reads every existing
+            ' row too.
+            adf.Fill(ds, tblName)
+            ' The builder must exist before Update, which then inserts the one added row.
+            Dim Cb As New OleDbCommandBuilder(adf)
+            Dim r As DataRow = ds.Tables(tblName).NewRow
+            ' filed1 and filed2 must name columns of tblName, or the assignment throws.
+            r(filed1) = f1.Text
+            r(filed2) = f2.Text
 
-        adf = New OleDbDataAdapter(sSql, cn)
-        ' Fill gives the table its columns so NewRow below has them, and it reads every existing
-        ' row too.
-        adf.Fill(ds, tblName)
-        ' The builder must exist before Update, which then inserts the one added row.
-        Dim Cb As New OleDbCommandBuilder(adf)
-        Dim r As DataRow = ds.Tables(tblName).NewRow
-        ' filed1 and filed2 must name columns of tblName, or the assignment throws.
-        r(filed1) = f1.Text
-        r(filed2) = f2.Text
+            ds.Tables(tblName).Rows.Add(r)
 
-        ds.Tables(tblName).Rows.Add(r)
+            adf.Update(ds, tblName)
 
-        adf.Update(ds, tblName)
-
-        cn.Close()
+            cn.Close()
+        Catch ex As Exception
+            cn.Close()
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
+            Exit Sub
+        End Try
         Me.Cursor = Cursors.WaitCursor
         MyFlashBox("הנתונים נשמרו", 1000)
         Me.Cursor = System.Windows.Forms.Cursors.Default

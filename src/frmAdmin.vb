@@ -18,8 +18,9 @@ Friend Class frmAdmin
 
             MyTable = dsTmp.Tables(0)
 
-            AdminPass.Text = MyTable.Rows(0).Item("AdminPass").ToString
-            AdminPass1.Text = MyTable.Rows(0).Item("AdminPass").ToString
+            ' Only the password's hash is kept, and it is not shown: the boxes start empty.
+            AdminPass.Text = ""
+            AdminPass1.Text = ""
 
             dsTmp.Dispose()
             da.Dispose()
@@ -50,8 +51,8 @@ Friend Class frmAdmin
             Exit Sub
         End If
 
-        sql = "UPDATE Configurations SET AdminPass='" & Replace(AdminPass.Text, "'", "''") & "'"
-        If ExecuteData(sql, "") Then
+        sql = "UPDATE Configurations SET AdminPass=?"
+        If ExecuteData(sql, "", HashPass(AdminPass.Text)) Then
             MyFlashBox("נשמר", 1000)
             Me.Close()
         End If

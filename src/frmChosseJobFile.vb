@@ -31,9 +31,9 @@ Friend Class frmChosseJobFile
                 If todo = "set" Then
 
                 ElseIf todo = "get" Then
-                    ' An empty or zero quantity falls back to DefaultQty.
+                    ' An empty, non-numeric or zero quantity falls back to DefaultQty.
                     If Qty.Text = "" Then Qty.Text = DefaultQty
-                    If CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
+                    If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                     ' Slot 0 holds the file name, slot 1 stays empty and slot 2 holds the copies.
                     getdet(0) = lstJobs.Text
                     getdet(1) = ""
@@ -51,7 +51,7 @@ Friend Class frmChosseJobFile
         If Asc(e.KeyChar) = System.Windows.Forms.Keys.Return Then
             If lstJobs.Text <> "" Then
                 If Qty.Text = "" Then Qty.Text = DefaultQty
-                If CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
+                If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
                 Getdet(2) = Qty.Text

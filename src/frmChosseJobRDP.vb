@@ -46,7 +46,8 @@ Friend Class frmChosseJobRDP
             ElseIf todo = "get" Then
                 If Qty.Text = "" Then Qty.Text = DefaultQty
 
-                If CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
+                ' Pasted text passes the key filter, so a non-numeric quantity falls back too.
+                If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
                 Getdet(2) = Qty.Text
@@ -60,11 +61,11 @@ Friend Class frmChosseJobRDP
     End Sub
 
     Private Sub lstJobs_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lstJobs.KeyPress
-        ' Here an empty or zero quantity falls back to "1", not DefaultQty.
+        ' Here an empty, non-numeric or zero quantity falls back to "1", not DefaultQty.
         If Asc(e.KeyChar) = System.Windows.Forms.Keys.Return Then
             If lstJobs.Text <> "" Then
                 If Qty.Text = "" Then Qty.Text = "1"
-                If CInt(Qty.Text) = 0 Then Qty.Text = "1"
+                If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = "1"
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
                 Getdet(2) = Qty.Text
@@ -104,6 +105,7 @@ Friend Class frmChosseJobRDP
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If
+        chosse.Dispose()
         lstJobs.Enabled = True
     End Sub
 

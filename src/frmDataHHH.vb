@@ -158,6 +158,8 @@ Friend Class frmDataHHH
     ''' found writes one record with quantity "1".
     ''' </summary>
     Sub PrintMarkItems(ByVal mode As Integer, ByVal RowNum As Integer)
+        Dim cn As New SqlConnection(cnSqlString)
+        Dim cn3 As SqlConnection = Nothing
         Try
             If Not checkMdb() Then Exit Sub
             Me.Cursor = Cursors.WaitCursor
@@ -170,7 +172,6 @@ Friend Class frmDataHHH
             ' Indexes 0 to 40 exist, but only 1 to 30 are filled and saved.
             Dim printArr(40) As String
 
-            Dim cn As New SqlConnection(cnSqlString)
             cn.Open()
 
             Dim startindx, endindx As Integer
@@ -224,7 +225,7 @@ Friend Class frmDataHHH
                             ' A second connection is opened because rdr is still reading on cn,
                             ' and a SqlConnection without multiple active result sets allows only
                             ' one open reader.
-                            Dim cn3 As New SqlConnection(cnSqlString)
+                            cn3 = New SqlConnection(cnSqlString)
                             cn3.Open()
                             ' The CTE keeps only the row with the highest ID for each ItemKey and
                             ' PriceListNumber pair, so each list contributes its most recent
@@ -257,6 +258,8 @@ Friend Class frmDataHHH
             Me.Cursor = Cursors.Default
             PrintSticks("select * from SeeDataXls", DefaultQty, "SeeDataXls", True, "")
         Catch ex As Exception
+            cn.Close()
+            If cn3 IsNot Nothing Then cn3.Close()
             Me.Cursor = Cursors.Default
             MsgBox("אירעה התקלה הבאה" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "selrotia - שים לב")
         End Try
@@ -268,6 +271,8 @@ Friend Class frmDataHHH
     ''' per unit of the line's quantity; any other value writes one record.
     ''' </summary>
     Sub PrintMarkDoc(ByVal mode As Integer, ByVal RowNum As Integer, ByVal QtyToPrint As String)
+        Dim cn As New SqlConnection(cnSqlString)
+        Dim cn3 As SqlConnection = Nothing
         Try
             If Not checkMdb() Then Exit Sub
             Me.Cursor = Cursors.WaitCursor
@@ -276,7 +281,6 @@ Friend Class frmDataHHH
             SumVat = Convert.ToDouble(GetMaam)
             ExecuteData("Delete From DataXls", "")
             Dim printArr(40) As String
-            Dim cn As New SqlConnection(cnSqlString)
             cn.Open()
 
 
@@ -333,14 +337,13 @@ Friend Class frmDataHHH
                             printArr(10) = rd("Localization").ToString
                             printArr(29) = rd("ForignName").ToString
 
-                            Dim cn3 As New SqlConnection(cnSqlString)
+                            cn3 = New SqlConnection(cnSqlString)
                             cn3.Open()
 
-                            ' This query groups by list and takes MAX(Price) on its own, so each
-                            ' list contributes its highest price rather than the price on its
-                            ' highest ID. This differs from the query in PrintMarkItems.
-                            Dim cmd2 As New SqlCommand("SELECT MAX(ID) AS ID, MAX(ItemKey) AS ItemKey, MAX(DISTINCT PriceListNumber) AS PriceListNumber, " & _
-                               " MAX(DISTINCT Price) AS Price FROM PriceLists WHERE     (ItemKey = @ItemKey) group by PriceListNumber", cn3)
+                            ' As in PrintMarkItems, each list contributes the price on its highest
+                            ' ID, its most recent entry.
+                            Dim cmd2 As New SqlCommand("SELECT a.ItemKey, a.PriceListNumber, a.Price FROM PriceLists a WHERE a.ItemKey = @ItemKey " & _
+                               " AND a.ID = (SELECT MAX(b.ID) FROM PriceLists b WHERE b.ItemKey = a.ItemKey AND b.PriceListNumber = a.PriceListNumber)", cn3)
                             cmd2.Parameters.AddWithValue("@ItemKey", rd("ItemKey").ToString)
 
                             Dim rd3 As SqlDataReader = cmd2.ExecuteReader()
@@ -371,6 +374,8 @@ Friend Class frmDataHHH
             Me.Cursor = Cursors.Default
             PrintSticks("select * from SeeDataXls", DefaultQty, "SeeDataXls", True, "")
         Catch ex As Exception
+            cn.Close()
+            If cn3 IsNot Nothing Then cn3.Close()
             Me.Cursor = Cursors.Default
             MsgBox("אירעה התקלה הבאה" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "selrotia - שים לב")
         End Try
@@ -382,10 +387,10 @@ Friend Class frmDataHHH
     ''' not rethrown, so the caller's loop carries on with the next label.
     ''' </summary>
     Sub Save_Rec(ByVal printArr() As String, ByVal FiledsNum As Integer)
+        Dim cn As OleDbConnection = Nothing
         Try
             Dim a As Linear
             Dim Barcodestr As String
-            Dim cn As OleDbConnection
             Dim d As OleDbCommandBuilder
             Dim da As OleDbDataAdapter
             Dim ds As DataSet
@@ -670,6 +675,7 @@ Friend Class frmDataHHH
             da.Update(ds, "DataXls")
             cn.Close()
         Catch ex As Exception
+            If cn IsNot Nothing Then cn.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
@@ -722,6 +728,8 @@ Friend Class frmDataHHH
             myTabPag.Text = "תעודה " & DocNumber
             myTabPag.Show()
             frm.tabPag = myTabPag
+            ' Closing the lines goes back to this form's page.
+            frm.ParentTabPage = tabPag
             frm.Show()
             ' Data is bound after Show: showing the form binds the grid anew, which drops a tick
             ' set before.
@@ -734,6 +742,8 @@ Friend Class frmDataHHH
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Dim CmdStr As String
+        ' A double-click on a header picks no row.
+        If e.RowIndex < 0 Then Exit Sub
         ' Header rows open the document's lines. Lines with Tree equal to 2 or with no positive
         ' quantity are left out.
         If DocHead Then

@@ -213,8 +213,8 @@ Friend Class frmEditConf
             Else
                 FolderBrowserDialog1.SelectedPath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments)
             End If
-            FolderBrowserDialog1.ShowDialog()
-            txtGbPath.Text = FolderBrowserDialog1.SelectedPath.ToString
+            ' A cancelled dialog keeps the setting.
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then txtGbPath.Text = FolderBrowserDialog1.SelectedPath.ToString
         Catch ex As Exception
             CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
         End Try
@@ -232,8 +232,7 @@ Friend Class frmEditConf
             Else
                 FolderBrowserDialog1.SelectedPath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments)
             End If
-            FolderBrowserDialog1.ShowDialog()
-            txtxlsPath.Text = FolderBrowserDialog1.SelectedPath.ToString
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then txtxlsPath.Text = FolderBrowserDialog1.SelectedPath.ToString
         Catch ex As Exception
             CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
         End Try
@@ -423,8 +422,9 @@ Friend Class frmEditConf
         myForm.Text1.PasswordChar = Chr(42)
         myForm.Label1.Text = "הקש סיסמה"
         myForm.ShowDialog()
-        ' Any input other than AdminPass, including an empty one from a closed box, cancels.
-        If y_n = AdminPass Then
+        ' Any input other than the admin password whose hash AdminPass keeps cancels, including
+        ' an empty one from a closed box once a password is set.
+        If HashPass(y_n, AdminPass) = AdminPass Then
             Dim G As New frmAdmin
             G.databind()
             G.ShowDialog()

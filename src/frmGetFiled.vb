@@ -26,7 +26,7 @@ Public Class frmGetFiled
                 getdet(2) = "SDate"
                 getdet(3) = ""
 
-                getdet(4) = "select * from SeeStockCount WHERE AND SDate>='bbbbb 00:00:00' AND SDate<='bbbbb 23:59:59'"
+                getdet(4) = "select * from SeeStockCount WHERE SDate>='bbbbb 00:00:00' AND SDate<='bbbbb 23:59:59'"
             ElseIf byLocation.Checked Then
                 getdet(0) = "Location"
                 getdet(1) = byLocation.Text

@@ -85,6 +85,8 @@ Friend Class frmGridOneF
         End Try
 	End Sub
 	Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        ' A double-click on a header picks no row.
+        If e.RowIndex < 0 Then Exit Sub
         Try
             If GridAction = CellDoubleClickAction.EditRec Then
                 Dim frm As New frmEditRec

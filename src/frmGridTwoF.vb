@@ -48,7 +48,7 @@ Friend Class frmGridTwoF
         Try
 
 
-            ' Any load error is swallowed and leaves the grid as it was.
+            ' A load error is shown and leaves the grid as it was.
             If FrmCnString = "" Then FrmCnString = cnString
             ' The query is built only while sql is empty, so a caller can set its own before the
             ' first refresh. It then stays in sql and is reused by every later refresh.
@@ -68,6 +68,7 @@ Friend Class frmGridTwoF
             DataGridView1.DataSource = dbSource
 
         Catch ex As Exception
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
   
@@ -120,6 +121,8 @@ Friend Class frmGridTwoF
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        ' A double-click on a header picks no row.
+        If e.RowIndex < 0 Then Exit Sub
         Try
             If GridAction = CellDoubleClickAction.EditRec Then
                 If Not UserAllowUpd Then Exit Sub

@@ -56,7 +56,7 @@ Friend Class frmGridTwoFsql
     Public Sub subrefresh()
         Try
             If FrmCnString = "" Then
-                FrmCnString = cnString
+                FrmCnString = cnSqlString
             End If
 
             ' The built query is kept in sql, so later refreshes reuse it even if tblName or
@@ -65,7 +65,7 @@ Friend Class frmGridTwoFsql
                 sql = "SELECT * FROM " & tblName & " ORDER BY " & SortfiledName
             End If
 
-            Dim cn As New SqlConnection(cnSqlString)
+            Dim cn As New SqlConnection(FrmCnString)
             Dim command As New SqlCommand(sql, cn)
             ' Off so that SELECT * adds no columns; only COL1 and COL2 show, bound by name below.
             DataGridView1.AutoGenerateColumns = False
@@ -102,6 +102,8 @@ Friend Class frmGridTwoFsql
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        ' A double-click on a header picks no row.
+        If e.RowIndex < 0 Then Exit Sub
         Try
 
             ' Only GetRec hands the row back and closes the dialog.

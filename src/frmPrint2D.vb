@@ -94,9 +94,9 @@ Friend Class frmPrint2D
                 Call SetDefaultSystemPrinter(printerName)
             End If
             Cursor = Cursors.WaitCursor
-            ' Each run gets its own folder under pic, named from the current time to the second.
-            ' Two runs in the same second share a folder.
-            godo = Application.StartupPath & "\pic\" & Format(Now, "ddMMyyyyhhmmss") & "\"
+            ' Each run gets its own folder under pic, named from the current 24-hour time to the
+            ' second. Two runs in the same second share a folder.
+            godo = Application.StartupPath & "\pic\" & Format(Now, "ddMMyyyyHHmmss") & "\"
             IO.Directory.CreateDirectory(godo)
             Refresh()
 
@@ -147,7 +147,8 @@ Friend Class frmPrint2D
                     Case "EAN-13"
                         eanBar = New OnBarcode.Barcode.Linear
                         eanBar.Type = OnBarcode.Barcode.BarcodeType.EAN13
-                        eanBar.Data = CLng(Barcode.Text) + i - 1
+                        ' Padded back to 12 digits, so a start code with leading zeros keeps them.
+                        eanBar.Data = (CLng(Barcode.Text) + i - 1).ToString.PadLeft(12, "0")
                         eanBar.ShowText = True
                         eanBar.TextFont = New System.Drawing.Font("Cambria", 20, System.Drawing.FontStyle.Bold)
                         eanBar.X = 3.2
@@ -160,12 +161,14 @@ Friend Class frmPrint2D
                         upcaBar.Data = Mid(Barcode.Text, 1, 11)
                         upcaBar.TextFont = New System.Drawing.Font("Arial", 9, System.Drawing.FontStyle.Bold)
                         upcaBar.TextMargin = 4
+                        upcaBar.drawBarcode(godo & upcaBar.Data & ".JPG")
 
                     Case "UPCA-No-Text"
                         upcaPlainBar = New OnBarcode.Barcode.Linear
                         upcaPlainBar.Type = OnBarcode.Barcode.BarcodeType.UPCA
                         upcaPlainBar.ShowText = False
                         upcaPlainBar.Data = Mid(Barcode.Text, 1, 11)
+                        upcaPlainBar.drawBarcode(godo & upcaPlainBar.Data & ".JPG")
                 End Select
             Next i
 
@@ -178,7 +181,9 @@ Friend Class frmPrint2D
         Catch ex As Exception
             Cursor = Cursors.Arrow
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
-
+        Finally
+            ' The system's default printer is put back.
+            If printerName <> "" And DefaultPrinterNameStr <> "" Then Call SetDefaultSystemPrinter(DefaultPrinterNameStr)
         End Try
 
 
@@ -325,7 +330,7 @@ Friend Class frmPrint2D
                     eanBar = New OnBarcode.Barcode.Linear
                     eanBar.Type = OnBarcode.Barcode.BarcodeType.EAN13
 
-                    eanBar.Data = CLng(Barcode.Text) + i - 1
+                    eanBar.Data = (CLng(Barcode.Text) + i - 1).ToString.PadLeft(12, "0")
                     eanBar.ShowText = True
                     eanBar.TextFont = New System.Drawing.Font("Cambria", 28, System.Drawing.FontStyle.Bold)
                     eanBar.X = 3.2
@@ -342,22 +347,22 @@ Friend Class frmPrint2D
             Cursor = Cursors.Arrow
 
             ' The last argument True makes Shell wait for the converter, so data.dbf is complete
-            ' before the label program starts.
-            Shell(Application.StartupPath & "\txt2dbf.exe " & Application.StartupPath & "\data.txt /W0 /R0 /N0 /Y0 /M0", 1, True)
+            ' before the label program starts. The paths are quoted, as they may hold spaces.
+            Shell("""" & Application.StartupPath & "\txt2dbf.exe"" """ & Application.StartupPath & "\data.txt"" /W0 /R0 /N0 /Y0 /M0", 1, True)
             Refresh()
             If Brl() Then
                 ' This also waits, so the default printer is restored only after the label program
-                ' exits, and only when Brl() returns True.
-                Shell("C:\expert\brl2.exe " & Application.StartupPath & "\yaaf.job", 3, True)
-                If DefaultPrinterNameStr <> "" Then
-                    Call SetDefaultSystemPrinter(DefaultPrinterNameStr)
-                End If
+                ' exits.
+                Shell("C:\expert\brl2.exe """ & Application.StartupPath & "\yaaf.job""", 3, True)
             End If
             Me.Close()
         Catch ex As Exception
             Cursor = Cursors.Arrow
+            FileClose(1)
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
-
+        Finally
+            ' The system's default printer is put back however the run ended.
+            If printerName <> "" And DefaultPrinterNameStr <> "" Then Call SetDefaultSystemPrinter(DefaultPrinterNameStr)
         End Try
 
     End Sub

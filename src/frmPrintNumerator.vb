@@ -65,10 +65,10 @@ Friend Class frmPrintNumerator
 
     End Sub
     Sub addBarcode(ByVal barcodeValue As String, ByVal dt As String)
+        Dim cn = New System.Data.OleDb.OleDbConnection
         Try
 
 
-            Dim cn = New System.Data.OleDb.OleDbConnection
             Dim ds = New DataSet
             cn.ConnectionString = cnString
             cn.Open()
@@ -175,12 +175,14 @@ Friend Class frmPrintNumerator
             da.Update(ds, "DataAutoNum")
             cn.Close()
         Catch wException As Exception
+            cn.Close()
             CMsgBox("התקלה הבאה אירעה" + vbCrLf + wException.Message)
         End Try
     End Sub
 
 
     Sub printBarcode(ByVal dt As String)
+        Dim MsgForm As New frmFlashBox
         Try
             Dim str As String = "select * from DataAutoNum where datetimestr=?"
             Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(str, cnString)
@@ -207,7 +209,6 @@ Friend Class frmPrintNumerator
                 getdet(0) = "AutoNumber.rpt"
             End If
 
-            Dim MsgForm As New frmFlashBox
             MsgForm.Timer1.Enabled = False
             MsgForm.Show()
             MsgForm.Refresh()
@@ -217,6 +218,7 @@ Friend Class frmPrintNumerator
             da.Fill(ds, "DataAutoNum")
 
             If ds.Tables(0).Rows.Count <= 0 Then
+                MsgForm.Close()
                 CMsgBox("תקלה בהדפסה")
                 da.Dispose()
                 ds.Dispose()
@@ -227,6 +229,7 @@ Friend Class frmPrintNumerator
             If getdet(1) = "Personal" Then
                 Dim SSRptPath = Application.StartupPath + "\Personal\" & getdet(0)
                 If Not System.IO.File.Exists(SSRptPath) Then
+                    MsgForm.Close()
                     SetDefaultSystemPrinter(DefaultPrinterNameStr)
                     CMsgBox("לא ניתן לטעון את הקובץ" + vbCrLf + SSRptPath)
                     Exit Sub
@@ -263,6 +266,7 @@ Friend Class frmPrintNumerator
 
 
         Catch wException As Exception
+            MsgForm.Close()
             CMsgBox("התקלה הבאה אירעה" + vbCrLf + wException.Message)
         End Try
     End Sub

@@ -19,7 +19,7 @@ Friend Class frmXls
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        If Not GetRec Or DataGridView1.CurrentRow Is Nothing Then Exit Sub
+        If Not GetRec Or DataGridView1.CurrentRow Is Nothing Or e.RowIndex < 0 Then Exit Sub
         getdet(0) = DataGridView1.CurrentRow.Cells("hebName").Value.ToString
         y_n = "yes"
         Me.Close()

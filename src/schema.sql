@@ -15,7 +15,8 @@ CREATE TABLE PrgConf (ID INTEGER PRIMARY KEY, CustomerName TEXT, HasExpert BOOLE
   AutoBarcode BOOLEAN, DeleteXls BOOLEAN, HHH BOOLEAN, hhhBarcode BOOLEAN, hasDel BOOLEAN, idf BOOLEAN, BarcodeFiled INTEGER);
 INSERT INTO PrgConf VALUES (1, '', 0, 0, 1, 1, 0, 0, 1, 0, 0, 0, 1);
 CREATE TABLE Configurations (ID INTEGER PRIMARY KEY, AdminPass TEXT, ServerName TEXT, dbSqlName TEXT, Uid TEXT, Pwd TEXT, Maam REAL);
-INSERT INTO Configurations VALUES (1, '', '127.0.0.1', 'hhh', 'hhh', 'hhhpw', 17);
+-- AdminPass keeps the admin password's salt and hash (HashPass); this one is the empty password's.
+INSERT INTO Configurations VALUES (1, 'k+s2vaZthGjRljwL2DG+CA==:E/nBSPV/3fI9O4edpGljhBVIIKhM0gY7AOV390VaXjs=', '127.0.0.1', 'hhh', 'hhh', 'hhhpw', 17);
 CREATE TABLE LblConf (sortindex INTEGER PRIMARY KEY, prgLbl TEXT, custLbl TEXT, notes TEXT);
 INSERT INTO LblConf VALUES (1, 'נתון1', '', '');
 INSERT INTO LblConf VALUES (2, 'נתון2', '', '');

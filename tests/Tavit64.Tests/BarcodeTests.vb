@@ -44,6 +44,25 @@ Public Class BarcodeTests
         Finally
             Directory.Delete(godo, True)
         End Try
+        ' Leading zeros stay in each number of the series.
+        godo = Run("012345678902", "EAN-13")
+        Try
+            Assert.Equal("0123456789043", Scan(Path.Combine(godo, "012345678904.JPG")).PadLeft(13, "0"c))
+        Finally
+            Directory.Delete(godo, True)
+        End Try
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub UpcaImageIsWritten()
+        Start()
+        Dim godo As String = Run("03600029145", "UPCA")
+        Try
+            Assert.Equal("036000291452", Scan(Path.Combine(godo, "03600029145.JPG")))
+        Finally
+            Directory.Delete(godo, True)
+        End Try
     End Sub
 
     <Fact>
@@ -66,8 +85,10 @@ Public Class BarcodeTests
         Assert.False(File.Exists(txt))
         File.Copy(FindUp("src/bin/Debug/net48/txt2dbf.exe"), conv)
         Try
+            ' A run that fails on the way leaves data.txt closed for the next one.
+            Run("99999999999999999999", "CODE-39", True)
             Run("1000", "CODE-39", True)
-            Assert.Single(Messages)
+            Assert.Equal(2, Messages.Count)
             Assert.Equal(4, File.ReadAllLines(txt).Length)
             Assert.Equal(3, BitConverter.ToInt32(File.ReadAllBytes(dbf), 4))
             Assert.Equal("1001", Scan(Path.Combine(Dir, "pic", "2.JPG")))

@@ -74,9 +74,11 @@ Public Class ErpTests
         Assert.Equal(2, lines.DataGridView1.RowCount)
         lines.cmdSelectAll.PerformClick()
         lines.cmdPrintByQty.PerformClick()
-        Dim r = Rows("select f2, f6, f7 from DataXls order by LineID")
+        Dim r = Rows("select f2, f6, f7, f11 from DataXls order by LineID")
         Assert.Equal({"1001", "1001", "1001", "1002", "1002"}, r.Cast(Of DataRow).Select(Function(x) x("f2").ToString))
         Assert.Equal("5001", r(0)("f7"))
+        ' The latest price of list 1, not its highest.
+        Assert.Equal("5.40 ש""ח", r(0)("f11"))
         Assert.Equal("ש""ח", r(0)("f6"))
         Assert.Empty(Messages)
     End Sub
@@ -111,6 +113,33 @@ Public Class ErpTests
         Assert.Equal(1, heads.DataGridView1.RowCount)
         Assert.Equal(5001, CInt(heads.DataGridView1.Rows(0).Cells("DocNumber").Value))
         Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub DocumentTypePickerReadsTheConnectionItIsGiven()
+        StartErp()
+        Dim g As New frmGridTwoFsql(0, "DocumentTypes", "DocumentID", "descr", "", "DocumentID")
+        g.FrmCnString = cnSqlString
+        cnSqlString = "server=127.0.0.1;Database=nosuchdb; Uid=hhh; Pwd=hhhpw;"
+        g.subrefresh()
+        Assert.True(g.DataGridView1.RowCount > 0)
+    End Sub
+
+    <Fact>
+    Public Sub DateIsPickedByAQuickDoubleClickAfterALatePress()
+        Start()
+        Dim d As Date = Today
+        Acts.Enqueue(Sub(f)
+                         Dim cal As ExtendedMonthCalendar = CType(f, frmCalendar).MonthCalendar1
+                         Dim press As New MouseEventArgs(MouseButtons.Left, 1, 1000, 1000, 0)
+                         Dim sel As New DateRangeEventArgs(#5/1/2024#, #5/1/2024#)
+                         Raise(cal, "OnMouseDown", press) : Raise(cal, "OnDateSelected", sel)
+                         Threading.Thread.Sleep(SystemInformation.DoubleClickTime + 100)
+                         For i = 1 To 2
+                             Raise(cal, "OnMouseDown", press) : Raise(cal, "OnDateSelected", sel)
+                         Next
+                     End Sub)
+        Assert.True(New frmCalendar().GetDate(d))
     End Sub
 
     <Fact>

@@ -1,15 +1,15 @@
 Public Class ExcelTests
     Const Layouts As String = "INSERT INTO xlsConf (hebName, colNum, filedName, doubleRow, doubleCol, doubleFix) VALUES " &
         "('two',1,'f1',0,0,0),('two',2,'f2',0,0,0),('cnt',1,'f1',1,3,0),('cnt',2,'f2',1,3,0),('cnt',3,'f3',1,3,0)," &
-        "('fix',1,'f1',1,0,2),('fix',2,'f2',1,0,2),('fix',3,'f3',1,0,2);"
+        "('fix',1,'f1',1,0,2),('fix',2,'f2',1,0,2),('fix',3,'f3',1,0,2),('ean',2,'f2',0,0,0),('ean',1,'f1',0,0,0);"
 
     ''' <summary>The main window's Excel import of book.xlsx (barcode, name, copies) with a layout.</summary>
-    Private Function Import(ByVal layout As String, Optional ByVal sql As String = "") As String
+    Private Function Import(ByVal layout As String, Optional ByVal sql As String = "", Optional ByVal sug As String = "CODE-128") As String
         Start(Layouts & sql)
         XlsConstantName = Path.Combine(Dir, "book.xlsx")
         File.Copy(FindUp("tests/Tavit64.Tests/book.xlsx"), XlsConstantName, True)
         DefaultXls = layout
-        BarcodeSug = "CODE-128"
+        BarcodeSug = sug
         MainForm.Show()
         MainForm.MenuDataXls.PerformClick()
         Pump()
@@ -37,6 +37,23 @@ Public Class ExcelTests
         Assert.Equal("Apple/1,Apple/2,תפוח/1,Pear 1kg/1,Pear 1kg/2,Pear 1kg/3", Import("cnt"))
         Assert.Equal("Apple/1,Apple/2,תפוח/1,תפוח/2,Pear 1kg/1,Pear 1kg/2", Import("fix"))
         Assert.Empty(Messages)
+        MainForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Ean13CodeGoesToTheFieldOfTheBarcodeColumn()
+        Assert.Equal("Apple/,תפוח/,Pear 1kg/", Import("ean", "", "Ean-13"))
+        Assert.Equal({"7290000000015", "7290000000022", "0000001234565"}, Rows("select f1 from DataXls order by LineID").Cast(Of DataRow).Select(Function(x) x("f1").ToString))
+        Assert.Empty(Messages)
+        MainForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AFailedImportClosesItsWaitWindow()
+        If Directory.Exists(Path.Combine(Dir, "PrevXls")) Then Directory.Delete(Path.Combine(Dir, "PrevXls"), True)
+        Import("two", "UPDATE PrgConf SET DeleteXls=1;")
+        Assert.Single(Messages)
+        Assert.Empty(Application.OpenForms.OfType(Of frmFlashBox))
         MainForm.Close()
     End Sub
 

@@ -101,6 +101,23 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
+    Public Sub PickersTakeTheDefaultForAQuantityThatIsNoNumber()
+        DefaultQty = 2
+        Dim frm As New frmChosseJobFile With {.todo = "get"}
+        frm.lstJobs.Items.Add("Mine.rpt")
+        frm.Show()
+        frm.Qty.Text = "x"
+        frm.lstJobs.SelectedIndex = 0
+        Assert.Equal({"Mine.rpt", "2"}, {getdet(0), getdet(2)})
+        Dim rdp As New frmChosseJobRDP With {.todo = "get"}
+        rdp.filllist()
+        rdp.Show()
+        rdp.Qty.Text = "y"
+        rdp.lstJobs.SelectedIndex = 1
+        Assert.Equal({jobArr(2, 1), "2"}, {getdet(0), getdet(2)})
+    End Sub
+
+    <Fact>
     Public Sub ANewRecordIsPrintedUnderItsPrefixedBarcode()
         printAfterNewOne = True : NumeratorPrefix = "P"
         Dim frm As New frmAddData

@@ -79,6 +79,28 @@ Public Class RecordTests
         Assert.Equal({"5901234123457"}, Barcodes())
         Assert.Equal("5901234123457", Scan(Rows("select barcodePic from DataXls")(0)(0)))
         f.Close()
+        ' A series counts on the twelve digits, each with its own check digit.
+        f = New frmAddData
+        f.Show()
+        f.Barcode1.Text = "590123412346" : f.Qty.Text = "3"
+        f.cmdOk.PerformClick()
+        Assert.Equal({"5901234123457", "5901234123464", "5901234123471", "5901234123488"}, Barcodes())
+        Assert.Equal("5901234123488", Scan(Rows("select barcodePic from DataXls order by LineID")(3)(0)))
+        Assert.Single(Messages)
+        MainForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ASingleRecordThatExistsIsRefusedAndKeptInTheForm()
+        Start("INSERT INTO DataXls (Barcode1, f1) VALUES ('D1', 'D1');")
+        Dim f As New frmAddData
+        f.Show()
+        f.Barcode1.Text = "D1" : f.f2.Text = "two"
+        f.cmdOk.PerformClick()
+        Assert.Equal({"ברקוד קיים"}, Messages)
+        Assert.Equal({"D1", "two"}, {f.Barcode1.Text, f.f2.Text})
+        Assert.Equal({"D1"}, Barcodes())
+        f.Close()
     End Sub
 
     <Fact>

@@ -87,6 +87,7 @@ Public Class SettingsTests
         Start()
         Dim conf As New frmEditConf
         conf.Show()
+        Dim seed As Object = Rows("select AdminPass from Configurations")(0)(0)
         Dim afterMismatch As Object = Nothing
         Inputs.Enqueue("")
         Acts.Enqueue(Sub(f)
@@ -98,21 +99,27 @@ Public Class SettingsTests
                          adm.cmdOk.PerformClick()
                      End Sub)
         conf.cmdAdmin.PerformClick()
-        Assert.Equal("", afterMismatch)
+        Assert.Equal(seed, afterMismatch)
         Assert.Equal("סיסמאת לא זהות", Messages.Single)
-        Assert.Equal("new", Rows("select AdminPass from Configurations")(0)(0))
+        ' Only a salted hash of the new password is kept.
+        Dim kept As String = Rows("select AdminPass from Configurations")(0)(0)
+        Assert.NotEqual("new", kept)
+        Assert.Equal(kept, HashPass("new", kept))
+        Assert.NotEqual(kept, HashPass("new"))
         ' The new password is asked at once.
         Inputs.Enqueue("")
         conf.cmdAdmin.PerformClick()
         Assert.Equal("הפעולה בוטלה", Messages.Last)
-        Dim opened As Boolean = False
+        Dim opened As Boolean = False, shown As String = Nothing
         Inputs.Enqueue("new")
         Acts.Enqueue(Sub(f)
                          opened = TypeOf f Is frmAdmin
+                         shown = CType(f, frmAdmin).AdminPass.Text
                          f.Close()
                      End Sub)
         conf.cmdAdmin.PerformClick()
         Assert.True(opened)
+        Assert.Equal("", shown)
     End Sub
 
     <Fact>
