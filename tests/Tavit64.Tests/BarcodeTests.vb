@@ -19,6 +19,18 @@ Public Class BarcodeTests
         End Using
     End Function
 
+    ''' <summary>
+    ''' Runs cmdOK and scans the image named file in the run folder, which is then deleted.
+    ''' </summary>
+    Private Function RunAndScan(ByVal start As String, ByVal type As String, ByVal file As String) As String
+        Dim godo As String = Run(start, type)
+        Try
+            Return Scan(Path.Combine(godo, file))
+        Finally
+            Directory.Delete(godo, True)
+        End Try
+    End Function
+
     <Theory>
     <InlineData("CODE-128")>
     <InlineData("QRCode")>
@@ -38,31 +50,16 @@ Public Class BarcodeTests
     Public Sub Ean13TakesTwelveDigitsAndAddsTheCheckDigit()
         Assert.Equal("1", CalcCheckSumEan13("400638133393"))
         Start()
-        Dim godo As String = Run("4006381333931", "EAN-13")
-        Try
-            Assert.Equal("4006381333931", Scan(Path.Combine(godo, "400638133393.JPG")))
-        Finally
-            Directory.Delete(godo, True)
-        End Try
+        Assert.Equal("4006381333931", RunAndScan("4006381333931", "EAN-13", "400638133393.JPG"))
         ' Leading zeros stay in each number of the series.
-        godo = Run("012345678902", "EAN-13")
-        Try
-            Assert.Equal("0123456789043", Scan(Path.Combine(godo, "012345678904.JPG")).PadLeft(13, "0"c))
-        Finally
-            Directory.Delete(godo, True)
-        End Try
+        Assert.Equal("0123456789043", RunAndScan("012345678902", "EAN-13", "012345678904.JPG").PadLeft(13, "0"c))
         Assert.Empty(Messages)
     End Sub
 
     <Fact>
     Public Sub UpcaImageIsWritten()
         Start()
-        Dim godo As String = Run("03600029145", "UPCA")
-        Try
-            Assert.Equal("036000291452", Scan(Path.Combine(godo, "03600029145.JPG")))
-        Finally
-            Directory.Delete(godo, True)
-        End Try
+        Assert.Equal("036000291452", RunAndScan("03600029145", "UPCA", "03600029145.JPG"))
     End Sub
 
     <Fact>
