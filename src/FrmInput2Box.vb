@@ -35,7 +35,7 @@ Public Class FrmInput2Box
 		If Text1Num = True Then
 			If Asc(e.KeyChar) = 8 Then Exit Sub
 			If Asc(e.KeyChar) = 13 Then
-				CmdOK.focus()
+				CmdOK.Focus()
 			ElseIf e.KeyChar = "."  Then 
 				If Text1.SelectionLength > 0 Then
 					Text1.Text = ""
@@ -50,7 +50,7 @@ Public Class FrmInput2Box
 				
 			ElseIf Not IsNumeric(e.KeyChar) Then 
 				e.Handled = True
-				Text1.focus()
+				Text1.Focus()
 			Else
 				If Text1.SelectionLength > 0 Then
 					Text1.Text = ""
@@ -69,7 +69,7 @@ Public Class FrmInput2Box
 		Else
 			If KeyAscii = 13 Then
 				If Text1.Text <> "" Then
-					Text2.focus()
+					Text2.Focus()
 				End If
 			End If
 		End If
@@ -89,7 +89,7 @@ Public Class FrmInput2Box
 	
 	
 	Private Sub FrmInput2Box_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Text1.focus()
+        Text1.Focus()
     End Sub
 	
 	''' <summary>

@@ -1,8 +1,7 @@
-Imports System.data
+Imports System.Data
 Imports System.Data.OleDb
-Imports System.Data.oledbcommandbuilder
 Imports System.IO
-Imports System.text
+Imports System.Text
 
 Module Module1
 
@@ -247,7 +246,7 @@ next0:
 
             'EXCEL
 
-            xlworksheet.Cells(1, 1) = sender.text
+            xlworksheet.Cells(1, 1) = sender.Text
             xlworksheet.Cells(1, 1).Font.Bold = True
             xlworksheet.Cells(1, 1).Font.Size = 12
 
@@ -286,7 +285,7 @@ next0:
 
             ' After the loop j equals Columns.Count. Example: 5 columns, firstCol False, 1 hidden
             ' gives 5 + 1 - 1 - 1 = 4, so the line ends at the left edge of column 4.
-            left = xlworksheet.Cells(6, j + 1 - j1 - hiddencol).left
+            left = xlworksheet.Cells(6, j + 1 - j1 - hiddencol).Left
 
 
             xlworksheet.Shapes.AddLine(0, xlworksheet.Cells(6, 1).Top, left, xlworksheet.Cells(6, 1).Top).Select()
@@ -316,7 +315,7 @@ next0:
             xlworksheet.Cells(shlast, 1).Font.Size = 11
             shlast += 1
             xlworksheet.Shapes.AddLine(0, xlworksheet.Cells(shlast, 1).Top, left, xlworksheet.Cells(shlast, 1).Top).Select()
-            xlApp.Selection.ShapeRange.line.Weight = 1
+            xlApp.Selection.ShapeRange.Line.Weight = 1
 
 
             xlworksheet.Cells(shlast + 1, 1) = "הופק ע""י ""מערכת ניהול הזמנות"" חברת דוגמה בע""מ " & " " & "טלפון: 000-0000000"

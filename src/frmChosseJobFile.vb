@@ -37,7 +37,7 @@ Friend Class frmChosseJobFile
                     ' Slot 0 holds the file name, slot 1 stays empty and slot 2 holds the copies.
                     getdet(0) = lstJobs.Text
                     getdet(1) = ""
-                Getdet(2) = Qty.Text
+                getdet(2) = Qty.Text
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             Else
@@ -54,7 +54,7 @@ Friend Class frmChosseJobFile
                 If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
-                Getdet(2) = Qty.Text
+                getdet(2) = Qty.Text
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             End If

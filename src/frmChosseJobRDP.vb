@@ -50,7 +50,7 @@ Friend Class frmChosseJobRDP
                 If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
-                Getdet(2) = Qty.Text
+                getdet(2) = Qty.Text
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             Else
@@ -68,7 +68,7 @@ Friend Class frmChosseJobRDP
                 If Not IsNumeric(Qty.Text) OrElse CInt(Qty.Text) = 0 Then Qty.Text = "1"
                 getdet(0) = lstJobs.Text
                 getdet(1) = ""
-                Getdet(2) = Qty.Text
+                getdet(2) = Qty.Text
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             End If
@@ -101,7 +101,7 @@ Friend Class frmChosseJobRDP
         chosse.todo = "get"
         lstJobs.Enabled = False
         If chosse.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Getdet(1) = "Personal"
+            getdet(1) = "Personal"
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If

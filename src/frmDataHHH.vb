@@ -484,7 +484,7 @@ Friend Class frmDataHHH
 
                 Case "DataMatrix"
                     bcQrDM = New DataMatrix
-                    bcQrDM.DataMode = DataMatrixDataMode.ModeAuto
+                    bcQrDM.DataMode = DataMatrixDataMode.Auto
                     bcQrDM.ProcessTilde = True
                     bcQrDM.Data = Barcodestr
                     bcQrDM.ImageFormat = ImageFormat.Jpeg
@@ -499,7 +499,7 @@ Friend Class frmDataHHH
                     ' set, so it uses the library's default format rather than the JPEG written to
                     ' disk.
                     bcQrDM = New DataMatrix
-                    bcQrDM.DataMode = DataMatrixDataMode.ModeAuto
+                    bcQrDM.DataMode = DataMatrixDataMode.Auto
                     bcQrDM.ProcessTilde = True
                     bcQrDM.Data = Barcodestr
                     dr.Item("barcodePic") = bcQrDM.drawBarcodeAsBytes()
@@ -587,7 +587,7 @@ Friend Class frmDataHHH
                     dr.Item("Pic3") = a1.drawBarcodeAsBytes()
                 Case "DataMatrix"
                     bcQrDM = New DataMatrix
-                    bcQrDM.DataMode = DataMatrixDataMode.ModeAuto
+                    bcQrDM.DataMode = DataMatrixDataMode.Auto
                     bcQrDM.ProcessTilde = True
                     bcQrDM.Data = Barcodestr
                     bcQrDM.ImageFormat = ImageFormat.Jpeg
@@ -598,7 +598,7 @@ Friend Class frmDataHHH
                     System.IO.File.WriteAllBytes(Application.StartupPath & "\" & Format(Now, "ddMMyy") & "\" & Barcodestr & ".JPG", bcQrDM.drawBarcodeAsBytes())
 
                     bcQrDM = New DataMatrix
-                    bcQrDM.DataMode = DataMatrixDataMode.ModeAuto
+                    bcQrDM.DataMode = DataMatrixDataMode.Auto
                     bcQrDM.ProcessTilde = True
                     bcQrDM.Data = Barcodestr
                     dr.Item("Pic3") = bcQrDM.drawBarcodeAsBytes()

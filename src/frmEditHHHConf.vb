@@ -18,7 +18,7 @@ Friend Class frmEditHHHConf
         Me.Close()
     End Sub
 
-    Private Sub CmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
+    Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
         Try
             dbSqlName = txtdbSqlName.Text
             ServerName = txtServerName.Text

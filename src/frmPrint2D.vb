@@ -118,7 +118,7 @@ Friend Class frmPrint2D
 
                     Case "DataMatrix"
                         dmBar = New OnBarcode.Barcode.DataMatrix
-                        dmBar.DataMode = OnBarcode.Barcode.DataMatrixDataMode.AUTO
+                        dmBar.DataMode = OnBarcode.Barcode.DataMatrixDataMode.Auto
                         dmBar.ProcessTilde = True
                         dmBar.Data = CLng(Barcode.Text) + i - 1
                         dmBar.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
@@ -303,7 +303,7 @@ Friend Class frmPrint2D
                 ElseIf BarcodeSug.Text = "DataMatrix" Then
 
                     dmBar = New OnBarcode.Barcode.DataMatrix
-                    dmBar.DataMode = OnBarcode.Barcode.DataMatrixDataMode.AUTO
+                    dmBar.DataMode = OnBarcode.Barcode.DataMatrixDataMode.Auto
                     dmBar.ProcessTilde = True
                     dmBar.Data = CLng(Barcode.Text) + i - 1
 

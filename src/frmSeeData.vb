@@ -3,22 +3,22 @@ Public Class frmSeeData
     Public tabCtrl As TabControl
     Public tabPag As TabPage
     ''' <summary>
-    ''' Swaps the designer placeholder captions for the ones from GetLbl. Only ln1 to ln12 are
+    ''' Swaps the designer placeholder captions for the ones from Getlbl. Only ln1 to ln12 are
     ''' mapped; the captions for fields 13 and 14 keep their designer text.
     ''' </summary>
     Public Sub SetLbl()
-        ln1.Text = GetLbl(ln1.Text)
-        ln2.Text = GetLbl(ln2.Text)
-        ln3.Text = GetLbl(ln3.Text)
-        ln4.Text = GetLbl(ln4.Text)
-        ln5.Text = GetLbl(ln5.Text)
-        ln6.Text = GetLbl(ln6.Text)
-        ln7.Text = GetLbl(ln7.Text)
-        ln8.Text = GetLbl(ln8.Text)
-        ln9.Text = GetLbl(ln9.Text)
-        ln10.Text = GetLbl(ln10.Text)
-        ln11.Text = GetLbl(ln11.Text)
-        ln12.Text = GetLbl(ln12.Text)
+        ln1.Text = Getlbl(ln1.Text)
+        ln2.Text = Getlbl(ln2.Text)
+        ln3.Text = Getlbl(ln3.Text)
+        ln4.Text = Getlbl(ln4.Text)
+        ln5.Text = Getlbl(ln5.Text)
+        ln6.Text = Getlbl(ln6.Text)
+        ln7.Text = Getlbl(ln7.Text)
+        ln8.Text = Getlbl(ln8.Text)
+        ln9.Text = Getlbl(ln9.Text)
+        ln10.Text = Getlbl(ln10.Text)
+        ln11.Text = Getlbl(ln11.Text)
+        ln12.Text = Getlbl(ln12.Text)
     End Sub
     ''' <summary>
     ''' Hides the tab strip once its last page is gone.

@@ -23,7 +23,6 @@ Namespace Global.OnBarcode.Barcode
 
     Public Enum DataMatrixDataMode
         Auto
-        ModeAuto
         ASCII
     End Enum
 
