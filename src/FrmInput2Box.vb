@@ -33,8 +33,8 @@ Public Class FrmInput2Box
 		On Error Resume Next
 		Dim KeyAscii As Integer = Asc(e.KeyChar)
 		If Text1Num = True Then
-			If Asc(e.KeyChar) = 8 Then Exit Sub
-			If Asc(e.KeyChar) = 13 Then
+			If Asc(e.KeyChar) = Keys.Back Then Exit Sub
+			If Asc(e.KeyChar) = Keys.Return Then
 				CmdOK.Focus()
 			ElseIf e.KeyChar = "."  Then 
 				If Text1.SelectionLength > 0 Then
@@ -67,7 +67,7 @@ Public Class FrmInput2Box
 				
 			End If
 		Else
-			If KeyAscii = 13 Then
+			If KeyAscii = Keys.Return Then
 				If Text1.Text <> "" Then
 					Text2.Focus()
 				End If
@@ -82,7 +82,7 @@ Public Class FrmInput2Box
 			' Characters below 32, such as backspace, still pass.
 			If ((KeyAscii < 48) Or (KeyAscii > 57)) And (KeyAscii >= 32) Then e.Handled = True
 		End If
-		If KeyAscii = 13 Then
+		If KeyAscii = Keys.Return Then
 			CmdOK_Click(Me, e)
 		End If
 	End Sub

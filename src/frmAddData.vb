@@ -502,7 +502,7 @@ Public Class frmAddData
     End Sub
     Private Sub Barcode1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Barcode1.KeyPress
         Dim KeyAscii As Integer = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             f2.Focus()
         End If
     End Sub
@@ -636,7 +636,7 @@ Public Class frmAddData
     End Function
     Private Sub Qty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Qty.KeyPress
         Dim KeyAscii As Integer = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             f2.Focus()
         End If
         ' Only digits and control characters such as Backspace and Enter get through.
@@ -649,7 +649,7 @@ Public Class frmAddData
     ''' Enter acts like Tab in f2–f10; f11–f14 are not included.
     ''' </summary>
     Private Sub f_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f5.KeyPress, f7.KeyPress, f6.KeyPress, f4.KeyPress, f3.KeyPress, f10.KeyPress, f9.KeyPress, f8.KeyPress, f2.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             SendKeys.Send("{TAB}")
         End If
     End Sub

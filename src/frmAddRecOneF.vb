@@ -62,11 +62,11 @@ ErrorHandler:
     End Sub
 
     Private Sub txtVal_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtVal.KeyPress
-        If Asc(eventArgs.KeyChar) = 8 Then
+        If Asc(eventArgs.KeyChar) = Keys.Back Then
             Exit Sub
         End If
         ' Enter moves to the next control instead of being typed.
-        If Asc(eventArgs.KeyChar) = 13 Then
+        If Asc(eventArgs.KeyChar) = Keys.Return Then
             eventArgs.Handled = True
             SendKeys.Send("{TAB}")
         End If

@@ -113,7 +113,7 @@ Public Class frmAddRecTwoF
     Private Sub f1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f1.KeyPress
         Dim KeyAscii = Asc(e.KeyChar)
         ' Enter walks f1, then f2, then Ok.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             f2.Focus()
 
         End If
@@ -122,7 +122,7 @@ Public Class frmAddRecTwoF
 
     Private Sub f2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f2.KeyPress
         Dim KeyAscii = Asc(e.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             cmdOk.Focus()
 
         End If

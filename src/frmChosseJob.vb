@@ -36,7 +36,7 @@ Friend Class frmChosseJob
 	End Sub
 	
 	Private Sub lstJobs_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles lstJobs.KeyPress
-		If Asc(eventArgs.KeyChar) = 13 Then 'enter
+		If Asc(eventArgs.KeyChar) = Keys.Return Then
 			If lstJobs.Text = "" Then Exit Sub
 			getdet(0) = lstJobs.Text
 			Me.DialogResult = System.Windows.Forms.DialogResult.OK

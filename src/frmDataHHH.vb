@@ -117,7 +117,7 @@ Friend Class frmDataHHH
                 DataGridView1.DataSource = dv
             End If
         Catch ex As Exception
-            MsgBox("התקלה הבאה אירעה" & Chr(13) & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
+            MsgBox("התקלה הבאה אירעה" & vbCr & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
         End Try
     End Sub
     Sub cmdSelectAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSelectAll.Click
@@ -150,7 +150,7 @@ Friend Class frmDataHHH
                 PrintMarkDoc(0, 0, "1")
             End If
         Catch ex As Exception
-            MsgBox("התקלה הבאה אירעה" & Chr(13) & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
+            MsgBox("התקלה הבאה אירעה" & vbCr & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
         End Try
     End Sub
     ''' <summary>
@@ -699,7 +699,7 @@ Friend Class frmDataHHH
             End If
 
         Catch ex As Exception
-            MsgBox("התקלה הבאה אירעה" & Chr(13) & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
+            MsgBox("התקלה הבאה אירעה" & vbCr & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
         End Try
     End Sub
 
@@ -790,7 +790,7 @@ Friend Class frmDataHHH
                 PrintMarkDoc(0, 0, "qty")
             End If
         Catch ex As Exception
-            MsgBox("התקלה הבאה אירעה" & Chr(13) & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
+            MsgBox("התקלה הבאה אירעה" & vbCr & ex.Message, MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שים לב")
         End Try
     End Sub
 

@@ -101,7 +101,7 @@ Friend Class frmEditConf
             y_n = "yes"
             Me.Close()
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -125,7 +125,7 @@ Friend Class frmEditConf
                 End If
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Friend Class frmEditConf
                 Me.orderAsc.Checked = True
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -216,7 +216,7 @@ Friend Class frmEditConf
             ' A cancelled dialog keeps the setting.
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then txtGbPath.Text = FolderBrowserDialog1.SelectedPath.ToString
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -234,7 +234,7 @@ Friend Class frmEditConf
             End If
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then txtxlsPath.Text = FolderBrowserDialog1.SelectedPath.ToString
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -289,7 +289,7 @@ Friend Class frmEditConf
             f.loadList()
             f.ShowDialog()
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -305,7 +305,7 @@ Friend Class frmEditConf
                 txtDefaultJob.Text = getdet(0)
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -328,7 +328,7 @@ Friend Class frmEditConf
                 End If
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -346,7 +346,7 @@ Friend Class frmEditConf
                 End If
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -370,7 +370,7 @@ Friend Class frmEditConf
                 txtDefaultXls.Text = getdet(0)
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -390,7 +390,7 @@ Friend Class frmEditConf
                 End If
             End If
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -412,7 +412,7 @@ Friend Class frmEditConf
             sf.databind()
             sf.ShowDialog()
         Catch ex As Exception
-            CMsgBox("התקלה הבאה אירעה" & Chr(13) & Chr(10) & ex.Message)
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 

@@ -136,8 +136,8 @@ Friend Class frmEditPrgConfig
     End Sub
 
     Private Sub CustomerName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CustomerName.KeyPress
-        ' Enter (13) moves focus on as Tab does.
-        If Asc(e.KeyChar) = 13 Then
+        ' Enter moves focus on as Tab does.
+        If Asc(e.KeyChar) = Keys.Return Then
             Windows.Forms.SendKeys.Send("{TAB}")
         End If
     End Sub

@@ -52,7 +52,7 @@ Public Class frmFindDataHHH
         keyASCII = Asc(e.KeyChar)
         ' Enter clears the other fields first, so the field being typed in is the one cmdOk_Click
         ' picks despite that order.
-        If keyASCII = 13 Then
+        If keyASCII = Keys.Return Then
             f2.Text = ""
             f2M.Text = ""
             f3.Text = ""
@@ -66,7 +66,7 @@ Public Class frmFindDataHHH
         Dim keyASCII As Integer
 
         keyASCII = Asc(e.KeyChar)
-        If keyASCII = 13 Then
+        If keyASCII = Keys.Return Then
             barcode1.Text = ""
             f2M.Text = ""
             f3.Text = ""
@@ -80,7 +80,7 @@ Public Class frmFindDataHHH
         Dim keyASCII As Integer
 
         keyASCII = Asc(e.KeyChar)
-        If keyASCII = 13 Then
+        If keyASCII = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f3.Text = ""
@@ -94,7 +94,7 @@ Public Class frmFindDataHHH
         Dim keyASCII As Integer
 
         keyASCII = Asc(e.KeyChar)
-        If keyASCII = 13 Then
+        If keyASCII = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f2M.Text = ""
@@ -108,7 +108,7 @@ Public Class frmFindDataHHH
         Dim keyASCII As Integer
 
         keyASCII = Asc(e.KeyChar)
-        If keyASCII = 13 Then
+        If keyASCII = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f2M.Text = ""

@@ -72,7 +72,7 @@ Public Class frmFindDataXls
     ''' </summary>
     Private Sub f2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f2.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f3.Text = ""
             f4.Text = ""
@@ -84,7 +84,7 @@ Public Class frmFindDataXls
     End Sub
     Private Sub f4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f4.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f3.Text = ""
             f2.Text = ""
@@ -97,7 +97,7 @@ Public Class frmFindDataXls
 
     Private Sub barcode1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles barcode1.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             f2.Text = ""
             f3.Text = ""
             f4.Text = ""
@@ -109,7 +109,7 @@ Public Class frmFindDataXls
     End Sub
     Private Sub f3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f3.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f4.Text = ""
@@ -121,7 +121,7 @@ Public Class frmFindDataXls
     End Sub
     Private Sub f7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f7.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f4.Text = ""
@@ -133,7 +133,7 @@ Public Class frmFindDataXls
     End Sub
     Private Sub f6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f6.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f4.Text = ""
@@ -145,7 +145,7 @@ Public Class frmFindDataXls
     End Sub
     Private Sub f5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles f5.KeyPress
         Dim keyAscii As Integer = Asc(e.KeyChar)
-        If keyAscii = 13 Then
+        If keyAscii = Keys.Return Then
             barcode1.Text = ""
             f2.Text = ""
             f4.Text = ""

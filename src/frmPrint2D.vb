@@ -25,7 +25,7 @@ Friend Class frmPrint2D
     Private Sub txtStr_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
 
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Barcode.Focus()
         End If
 
@@ -40,7 +40,7 @@ Friend Class frmPrint2D
 			eventArgs.Handled = True
 		End If
 		
-		If KeyAscii = 13 Then
+		If KeyAscii = Keys.Return Then
 			Qty.Focus()
 		End If
 	End Sub

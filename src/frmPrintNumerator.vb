@@ -17,7 +17,7 @@ Friend Class frmPrintNumerator
         If (KeyAscii < 48 Or KeyAscii > 57) And KeyAscii >= 32 Then
             e.Handled = True
         End If
-        If KeyAscii = &HD Then
+        If KeyAscii = Keys.Return Then
             Me.cmdPrint.Focus()
         End If
     End Sub
