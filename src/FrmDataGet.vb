@@ -4,7 +4,7 @@ Friend Class FrmDataGet
     Public lastlblHead As String
     Public Sub SetLbl()
         For i As Integer = 1 To 10
-            DataGridView1.Columns("f" & CStr(i)).HeaderText = Getlbl(DataGridView1.Columns("f" & CStr(i)).HeaderText)
+            DataGridView1.Columns("f" & i).HeaderText = Getlbl(DataGridView1.Columns("f" & i).HeaderText)
         Next
     End Sub
     Public GridAction As CellDoubleClickAction

@@ -99,8 +99,7 @@ next0:
         Try
             ' NewCopyTmp is cleared first, so an empty new_copy leaves it empty and an error
             ' partway through leaves only the rows copied so far.
-            Dim sql4 As String = "delete from NewCopyTmp"
-            ExecuteData(sql4, "")
+            ExecuteData("delete from NewCopyTmp", "")
             sqlq = "SELECT * FROM new_copy"
 
             dad = New OleDbDataAdapter(sqlq, cnString)
@@ -125,7 +124,6 @@ next0:
 
             Next
 
-            dad.Dispose()
             dad.Dispose()
 
         Catch ex As Exception
@@ -185,7 +183,7 @@ next0:
 
     Public Sub writexls(ByRef DataGridView1 As DataGridView, ByVal sender As Object, ByVal firstCol As Boolean, Optional ByVal a As Integer = 0, Optional ByVal b As Integer = 0, Optional ByVal c As Integer = 0)
         Dim time As Integer
-        Dim titr, sh As String
+        Dim titr As String
         Dim shlast As Long
 
         If DataGridView1.Rows.Count = 0 Then CMsgBox("אין שורות ליצוא") : Exit Sub
@@ -221,9 +219,7 @@ next0:
             Dim i As Integer
             Dim j As Short
             Dim j1 As Short
-            Dim i1 As Long
 
-            Dim hid As Integer
             Dim hiddencol As Integer
             Dim left As Integer
 
@@ -321,7 +317,7 @@ next0:
             xlworksheet.Cells(shlast + 1, 1) = "הופק ע""י ""מערכת ניהול הזמנות"" חברת דוגמה בע""מ " & " " & "טלפון: 000-0000000"
             xlworksheet.Cells(shlast + 1, 1).Font.Bold = True
             ' i equals Rows.Count after the loop.
-            xlworksheet.Range("A" & (CStr(i + 4))).Select()
+            xlworksheet.Range("A" & i + 4).Select()
 
             xlworkbook.SaveAs(titr)
 

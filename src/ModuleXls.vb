@@ -105,9 +105,7 @@ Module ModuleXls
                                 End If
                             End With
                         Next
-                        ' fileds_num - 1 + 1 is just fileds_num, so this is the same all-blank
-                        ' test as above.
-                        If checkEmpty = fileds_num - 1 + 1 Then
+                        If checkEmpty = fileds_num Then
                             ItemNum = ItemNum + 1
                         End If
                     Next
@@ -166,7 +164,7 @@ Module ModuleXls
             If Module1.DeleteXls = True Then
                 ' The PrevXls folder must already exist. If it does not, File.Move throws and the
                 ' handler below shows the message.
-                File.Move((fileName), Application.StartupPath & "\PrevXls\xls" & Format(Now, "ddMMyyHHmmss") & ".bak")
+                File.Move(fileName, Application.StartupPath & "\PrevXls\xls" & Format(Now, "ddMMyyHHmmss") & ".bak")
             End If
             frmWait.unload_s()
         Catch ex As Exception

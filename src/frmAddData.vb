@@ -78,7 +78,6 @@ Public Class frmAddData
                 f6.Text = f6.Text.ToUpper
 
             End If
-            Dim abc As Long = 0
             If AutoBarcode = True And Barcode1.Text = "" Then
                 Barcode1.Text = GetNextBarcode()
             End If

@@ -3,7 +3,6 @@ Option Explicit On
 Friend Class frmAdmin
     Inherits System.Windows.Forms.Form
     Sub databind()
-        Dim cn As System.Data.OleDb.OleDbConnection
         Dim dsTmp As System.Data.DataSet
         Dim sdata As String
         Dim da As System.Data.OleDb.OleDbDataAdapter

@@ -165,7 +165,7 @@ Friend Class frmDataHHH
             Me.Cursor = Cursors.WaitCursor
             Dim DocNumberHHH As String = ""
             Dim SumVat As Double = 0
-            SumVat = Convert.ToDouble(GetMaam)
+            SumVat = GetMaam()
             ' DataXls is emptied before each run, so the printed table holds only this run's
             ' labels.
             ExecuteData("Delete From DataXls", "")
@@ -278,7 +278,7 @@ Friend Class frmDataHHH
             Me.Cursor = Cursors.WaitCursor
             Dim DocNumberHHH As String = ""
             Dim SumVat As Double = 0
-            SumVat = Convert.ToDouble(GetMaam)
+            SumVat = GetMaam()
             ExecuteData("Delete From DataXls", "")
             Dim printArr(40) As String
             cn.Open()
@@ -688,7 +688,7 @@ Friend Class frmDataHHH
             y_n = ""
             getdet(0) = ""
             Dim frmInputBox1 As New frmInputBox
-            frmInputBox1.Label1.Text = vbCrLf & ("מספר תעודה")
+            frmInputBox1.Label1.Text = vbCrLf & "מספר תעודה"
             frmInputBox1.TextNum = True
             If frmInputBox1.ShowDialog() = System.Windows.Forms.DialogResult.Yes Then
                 If y_n = "" Then Exit Sub
@@ -712,7 +712,7 @@ Friend Class frmDataHHH
             Dim frm As New frmDataHHH
             frm.Doc = Doc
             frm.DocHead = False
-            frm.Label1.Text = ("בחירת שורות להדפסה") & " - תעודה " & DocNumber
+            frm.Label1.Text = "בחירת שורות להדפסה" & " - תעודה " & DocNumber
             frm.DataGridView1.Columns(0).Visible = True
             frm.cmdFilter.Enabled = False
             frm.cmdByNum.Enabled = False

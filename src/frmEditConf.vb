@@ -92,8 +92,7 @@ Friend Class frmEditConf
             ' The connection string is rebuilt from the new folder and file. Neither piece carries
             ' a backslash at the joint, so one is inserted: "C:\Data" and "tavit.mdb" give Data
             ' Source=C:\Data\tavit.mdb.
-            Dim myCnStr() As String = {"Provider=Microsoft.Jet.OLEDB.4.0;Data Source=", dbPath, "\" & dbFileName, ";Jet OLEDB:Database Password=YOUR_PASSWORD;Persist Security Info=False"}
-            cnString = String.Concat(myCnStr)
+            cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & "\" & dbFileName & ";Jet OLEDB:Database Password=YOUR_PASSWORD;Persist Security Info=False"
 
             ' This is set only after the config file is written and the connection string is
             ' rebuilt. Any exception in those steps leaves y_n as it was, so callers never see
@@ -113,7 +112,7 @@ Friend Class frmEditConf
             commOpen.Filter = "Access files (*.mdb)|*.mdb"
             If commOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 If commOpen.FileName <> "" Then
-                    If FileExists((commOpen.FileName)) Then
+                    If FileExists(commOpen.FileName) Then
                         ' The folder comes with no trailing separator: "C:\Data\tavit.mdb" gives
                         ' "C:\Data" and "tavit.mdb". The connection string and the reopen below
                         ' rely on that form.
@@ -320,7 +319,7 @@ Friend Class frmEditConf
             commOpen.Filter = "Jpg files (*.Jpg)|*.Jpg"
             If commOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 If commOpen.FileName <> "" Then
-                    If FileExists((commOpen.FileName)) Then
+                    If FileExists(commOpen.FileName) Then
                         txtLogo2.Text = commOpen.FileName
                     Else
                         CMsgBox("שם הקובץ לא חוקי")
@@ -338,7 +337,7 @@ Friend Class frmEditConf
             commOpen.Filter = "Jpg files (*.Jpg)|*.Jpg"
             If commOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 If commOpen.FileName <> "" Then
-                    If FileExists((commOpen.FileName)) Then
+                    If FileExists(commOpen.FileName) Then
                         txtLogo3.Text = commOpen.FileName
                     Else
                         CMsgBox("שם הקובץ לא חוקי")

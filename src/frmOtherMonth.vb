@@ -17,7 +17,6 @@ Friend Class frmOtherMonth
 	
 	Private Sub frmOtherMonth_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		Select Case KeyCode
 			Case System.Windows.Forms.Keys.Escape
 				' Works from any control because KeyPreview is on.
@@ -30,7 +29,7 @@ Friend Class frmOtherMonth
 		For yer = -3 To 2
 			' Each insert goes to the top, so the list runs from two years back down to three
 			' years ahead, and index 0 is two years back.
-			yearlist.Items.Insert(0, CStr(CShort(Year(Today)) - yer))
+			yearlist.Items.Insert(0, CStr(Year(Today) - yer))
 		Next yer 
         yearlist.SetSelected(0, True)
 	End Sub

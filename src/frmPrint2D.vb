@@ -237,9 +237,7 @@ Friend Class frmPrint2D
         Dim qrBar As OnBarcode.Barcode.QRCode
         Dim dmBar As OnBarcode.Barcode.DataMatrix
         Dim linBar As OnBarcode.Barcode.Linear
-        Dim null As System.Drawing.Bitmap
         Dim eanBar As OnBarcode.Barcode.Linear
-        Dim null3 As System.Drawing.Bitmap
         ' The converter is checked first so that nothing is written when it is absent.
         If Not IO.File.Exists(Application.StartupPath & "\txt2dbf.exe") Then
             CMsgBox("חסר הקובץ txt2dbf.exe")
@@ -325,7 +323,7 @@ Friend Class frmPrint2D
                     linBar.Y = 120
                     linBar.Format = System.Drawing.Imaging.ImageFormat.Jpeg
                     linBar.drawBarcode(Application.StartupPath & "\pic\" & i & ".JPG")
-                    null = linBar.drawBarcode
+                    linBar.drawBarcode()
                 ElseIf BarcodeSug.Text = "EAN-13" Then
                     eanBar = New OnBarcode.Barcode.Linear
                     eanBar.Type = OnBarcode.Barcode.BarcodeType.EAN13
@@ -337,7 +335,7 @@ Friend Class frmPrint2D
                     eanBar.Y = 120
                     eanBar.Format = System.Drawing.Imaging.ImageFormat.Jpeg
                     eanBar.drawBarcode(Application.StartupPath & "\pic\" & i & ".JPG")
-                    null3 = eanBar.drawBarcode
+                    eanBar.drawBarcode()
                 End If
 
             Next i

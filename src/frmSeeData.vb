@@ -69,7 +69,6 @@ Public Class frmSeeData
             If ds.Tables(0).Rows.Count = 0 Then
                 CMsgBox("תקלה באיתור רשומה")
                 adp.Dispose()
-                adp.Dispose()
                 Exit Sub
             End If
             Dim tbl As DataTable = ds.Tables(0)
@@ -90,7 +89,6 @@ Public Class frmSeeData
             f13.Text = tbl.Rows(0).Item("f13").ToString()
             f14.Text = tbl.Rows(0).Item("f14").ToString()
             LineID.Text = tbl.Rows(0).Item("LineID").ToString()
-            adp.Dispose()
             adp.Dispose()
 
         Catch ex As System.Exception
