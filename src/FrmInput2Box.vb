@@ -58,9 +58,9 @@ Public Class FrmInput2Box
 				' The text as it would be with the digit at the caret: "12.3" accepts one more
 				' decimal and "12.34" none, while a seventh whole digit is blocked wherever it goes.
 				Dim NewText As String = Text1.Text.Insert(Text1.SelectionStart, e.KeyChar)
-				Dim Zeros As Integer = InStr(NewText, ".")
-				If Zeros > 0 Then
-					If Len(Mid(NewText, Zeros + 1)) > 2 Or Zeros > 7 Then e.Handled = True
+				Dim PointPos As Integer = InStr(NewText, ".")
+				If PointPos > 0 Then
+					If Len(Mid(NewText, PointPos + 1)) > 2 Or PointPos > 7 Then e.Handled = True
 				Else
 					If Len(NewText) > 6 Then e.Handled = True
 				End If

@@ -8,12 +8,12 @@ Friend Class frmChosseJobFile
 	''' only. GetFiles throws if that folder is missing.
 	''' </summary>
 	Sub filllist1()
-		Dim foo As String
+		Dim filePath As String
 		Dim files As String()
 		files = IO.Directory.GetFiles(Application.StartupPath & "\Personal", "*.*", IO.SearchOption.TopDirectoryOnly)
-		For Each foo In files
-			If UCase(foo).EndsWith(".RPT") Then lstJobs.Items.Add(System.IO.Path.GetFileName(foo))
-		Next foo
+		For Each filePath In files
+			If UCase(filePath).EndsWith(".RPT") Then lstJobs.Items.Add(System.IO.Path.GetFileName(filePath))
+		Next filePath
         Qty.Text = DefaultQty
     End Sub
 

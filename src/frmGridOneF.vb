@@ -57,8 +57,8 @@ Friend Class frmGridOneF
             DataGridView1.DataSource = bindingSource1
             DataGridView1.Columns("COL1").DataPropertyName = filedName
             DataGridView1.RowTemplate.Height = 30
-		Catch eee As Exception
-            CMsgBox("התקלה הבאה אירעה" & vbCrLf & eee.Message)
+		Catch ex As Exception
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
 		End Try
 	End Sub
 	

@@ -49,7 +49,7 @@ Friend Class frmPrint2D
     ''' closes the dialog.
     ''' </summary>
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        Dim godo As String
+        Dim folder As String
         Dim i As Integer
         Dim qrBar As OnBarcode.Barcode.QRCode
         Dim dmBar As OnBarcode.Barcode.DataMatrix
@@ -96,8 +96,8 @@ Friend Class frmPrint2D
             Cursor = Cursors.WaitCursor
             ' Each run gets its own folder under pic, named from the current 24-hour time to the
             ' second. Two runs in the same second share a folder.
-            godo = Application.StartupPath & "\pic\" & Format(Now, "ddMMyyyyHHmmss") & "\"
-            IO.Directory.CreateDirectory(godo)
+            folder = Application.StartupPath & "\pic\" & Format(Now, "ddMMyyyyHHmmss") & "\"
+            IO.Directory.CreateDirectory(folder)
             Refresh()
 
 
@@ -114,7 +114,7 @@ Friend Class frmPrint2D
                         ' Catch reports it, and files already written stay in the folder.
                         qrBar.Data = CLng(Barcode.Text) + i - 1
                         qrBar.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
-                        IO.File.WriteAllBytes(godo & CLng(Barcode.Text) + i - 1 & ".JPG", qrBar.drawBarcodeAsBytes)
+                        IO.File.WriteAllBytes(folder & CLng(Barcode.Text) + i - 1 & ".JPG", qrBar.drawBarcodeAsBytes)
 
                     Case "DataMatrix"
                         dmBar = New OnBarcode.Barcode.DataMatrix
@@ -124,7 +124,7 @@ Friend Class frmPrint2D
                         dmBar.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
                         ' DataMatrix files are named by loop index (1.JPG, 2.JPG, ...), not by the
                         ' encoded number as the other types are.
-                        IO.File.WriteAllBytes(godo & i & ".JPG", dmBar.drawBarcodeAsBytes)
+                        IO.File.WriteAllBytes(folder & i & ".JPG", dmBar.drawBarcodeAsBytes)
 
                     Case "CODE-39", "CODE-128"
                         linBar = New OnBarcode.Barcode.Linear
@@ -142,7 +142,7 @@ Friend Class frmPrint2D
                         linBar.Y = 120
                         linBar.Format = System.Drawing.Imaging.ImageFormat.Jpeg
                         ' The file is named after the number just assigned to Data.
-                        linBar.drawBarcode(godo & linBar.Data & ".JPG")
+                        linBar.drawBarcode(folder & linBar.Data & ".JPG")
 
                     Case "EAN-13"
                         eanBar = New OnBarcode.Barcode.Linear
@@ -154,28 +154,28 @@ Friend Class frmPrint2D
                         eanBar.X = 3.2
                         eanBar.Y = 120
                         eanBar.Format = System.Drawing.Imaging.ImageFormat.Jpeg
-                        eanBar.drawBarcode(godo & eanBar.Data & ".JPG")
+                        eanBar.drawBarcode(folder & eanBar.Data & ".JPG")
                     Case "UPCA"
                         upcaBar = New OnBarcode.Barcode.Linear
                         upcaBar.Type = OnBarcode.Barcode.BarcodeType.UPCA
                         upcaBar.Data = Mid(Barcode.Text, 1, 11)
                         upcaBar.TextFont = New System.Drawing.Font("Arial", 9, System.Drawing.FontStyle.Bold)
                         upcaBar.TextMargin = 4
-                        upcaBar.drawBarcode(godo & upcaBar.Data & ".JPG")
+                        upcaBar.drawBarcode(folder & upcaBar.Data & ".JPG")
 
                     Case "UPCA-No-Text"
                         upcaPlainBar = New OnBarcode.Barcode.Linear
                         upcaPlainBar.Type = OnBarcode.Barcode.BarcodeType.UPCA
                         upcaPlainBar.ShowText = False
                         upcaPlainBar.Data = Mid(Barcode.Text, 1, 11)
-                        upcaPlainBar.drawBarcode(godo & upcaPlainBar.Data & ".JPG")
+                        upcaPlainBar.drawBarcode(folder & upcaPlainBar.Data & ".JPG")
                 End Select
             Next i
 
             Cursor = Cursors.Arrow
             ' Opening the folder path shows the new images in the desktop's file browser; where
             ' no desktop opens it, the images are still written.
-            Try : Process.Start(godo) : Catch : End Try
+            Try : Process.Start(folder) : Catch : End Try
             Me.Close()
 
         Catch ex As Exception
@@ -233,7 +233,7 @@ Friend Class frmPrint2D
     ''' </summary>
     Private Sub cmdExpert_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExpert.Click
         Dim i As Integer
-        Dim tyt As String
+        Dim dataLine As String
         Dim qrBar As OnBarcode.Barcode.QRCode
         Dim dmBar As OnBarcode.Barcode.DataMatrix
         Dim linBar As OnBarcode.Barcode.Linear
@@ -275,19 +275,19 @@ Friend Class frmPrint2D
 
             For i = 1 To CInt(Qty.Text)
 
-                tyt = ""
+                dataLine = ""
 
-                tyt = tyt & Chr(179) & title_txt.Text
+                dataLine = dataLine & Chr(179) & title_txt.Text
 
-                tyt = tyt & Chr(179) & CLng(Barcode.Text) + i - 1
+                dataLine = dataLine & Chr(179) & CLng(Barcode.Text) + i - 1
                 ' The path uses the loop index, matching the image written for the same i below.
                 ' The pic folder must already exist, because this method does not create it.
-                tyt = tyt & Chr(179) & Application.StartupPath & "\pic\" & i & ".JPG"
+                dataLine = dataLine & Chr(179) & Application.StartupPath & "\pic\" & i & ".JPG"
 
-                tyt = tyt & Chr(179)
+                dataLine = dataLine & Chr(179)
 
                 ' Every row gets FALSE in the BR_CONTROL column.
-                PrintLine(1, tyt & "FALSE" & Chr(179))
+                PrintLine(1, dataLine & "FALSE" & Chr(179))
                 If BarcodeSug.Text = "QRCode" Then
 
                     qrBar = New OnBarcode.Barcode.QRCode

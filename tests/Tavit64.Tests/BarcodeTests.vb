@@ -23,11 +23,11 @@ Public Class BarcodeTests
     ''' Runs cmdOK and scans the image named file in the run folder, which is then deleted.
     ''' </summary>
     Private Function RunAndScan(ByVal start As String, ByVal type As String, ByVal file As String) As String
-        Dim godo As String = Run(start, type)
+        Dim folder As String = Run(start, type)
         Try
-            Return Scan(Path.Combine(godo, file))
+            Return Scan(Path.Combine(folder, file))
         Finally
-            Directory.Delete(godo, True)
+            Directory.Delete(folder, True)
         End Try
     End Function
 
@@ -37,12 +37,12 @@ Public Class BarcodeTests
     Public Sub SeriesOfImagesScansBackToItsNumbers(ByVal type As String)
         Start()
         printerName = "Label" ' a configured printer that this system can't make its default
-        Dim godo As String = Run("1000", type)
+        Dim folder As String = Run("1000", type)
         Try
             Assert.Empty(Messages)
-            Assert.Equal({"1000", "1001", "1002"}, Directory.GetFiles(godo).OrderBy(Function(s) s).Select(AddressOf Scan))
+            Assert.Equal({"1000", "1001", "1002"}, Directory.GetFiles(folder).OrderBy(Function(s) s).Select(AddressOf Scan))
         Finally
-            printerName = Nothing : Directory.Delete(godo, True)
+            printerName = Nothing : Directory.Delete(folder, True)
         End Try
     End Sub
 

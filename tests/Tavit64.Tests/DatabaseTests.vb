@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 3: the program's own database through the Jet stand-in and src/schema.sql.
+''' The program's own database through the Jet stand-in and src/schema.sql.
 ''' </summary>
 Public Class DatabaseTests
     <Fact>

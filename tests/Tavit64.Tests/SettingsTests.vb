@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 4: Conf.DAT, the program flags and captions, and the settings screens.
+''' Conf.DAT, the program flags and captions, and the settings screens.
 ''' </summary>
 Public Class SettingsTests
     ''' <summary>Chooses file in the file dialog dlg as a person would: its name typed, then Open (Mono's dialog).</summary>
